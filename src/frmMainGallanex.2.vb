@@ -1,0 +1,4 @@
+Partial Public Class frmMainGallanex
+    Inherits System.Windows.Forms.Form
+
+End Class

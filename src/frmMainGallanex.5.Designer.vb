@@ -1,0 +1,57 @@
+Partial Class frmMainGallanex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Friend WithEvents btnClearImg_File As System.Windows.Forms.Button
+    Friend WithEvents btnLoadImg_File As System.Windows.Forms.Button
+    Friend WithEvents txtImgPath_File As System.Windows.Forms.TextBox
+    Friend WithEvents btnClearImg_Info As System.Windows.Forms.Button
+    Friend WithEvents btnLoadImg_Info As System.Windows.Forms.Button
+    Friend WithEvents txtImgPath_Info As System.Windows.Forms.TextBox
+    Friend WithEvents cbTrans_Ico01 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTrans_Ico02 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTrans_Ico03 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents gpImg_Logo As System.Windows.Forms.GroupBox
+    Friend WithEvents gpImg_Icon As System.Windows.Forms.GroupBox
+    Friend WithEvents gpImg_File As System.Windows.Forms.GroupBox
+    Friend WithEvents gpImg_Info As System.Windows.Forms.GroupBox
+    Friend WithEvents btnLoadImg_Ico01 As System.Windows.Forms.Button
+    Friend WithEvents btnClearImg_Ico01 As System.Windows.Forms.Button
+    Friend WithEvents txtImgPath_Ico01 As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents btnLoadImg_Ico02 As System.Windows.Forms.Button
+    Friend WithEvents btnClearImg_Ico02 As System.Windows.Forms.Button
+    Friend WithEvents txtImgPath_Ico02 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents btnLoadImg_Ico03 As System.Windows.Forms.Button
+    Friend WithEvents btnClearImg_Ico03 As System.Windows.Forms.Button
+    Friend WithEvents txtImgPath_Ico03 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btnExDS As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtExportPath As System.Windows.Forms.TextBox
+    Friend WithEvents cbExptPreview As System.Windows.Forms.CheckBox
+    Friend WithEvents cbExptINI As System.Windows.Forms.CheckBox
+    Friend WithEvents cbExptBMP As System.Windows.Forms.CheckBox
+    Friend WithEvents cbExptGBA As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbSideB As System.Windows.Forms.RadioButton
+    Friend WithEvents rbSideA As System.Windows.Forms.RadioButton
+    Friend WithEvents pbInfo As System.Windows.Forms.PictureBox
+    Friend WithEvents pbFile As System.Windows.Forms.PictureBox
+    Friend WithEvents pbIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents pbLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents rbGBA As System.Windows.Forms.RadioButton
+    Friend WithEvents pbGBA As System.Windows.Forms.PictureBox
+    Friend WithEvents gpImg_GBA As System.Windows.Forms.GroupBox
+    Friend WithEvents btnClearImg_GBA As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class
