@@ -1,5 +1,5 @@
 Imports System.IO
-Imports ZimG2
+Imports R4TC.ZimG2
 
 Partial Public Class frmMainGallanex
     Inherits System.Windows.Forms.Form
