@@ -130,6 +130,31 @@ Partial Public Class frmMainGallanex
         End If
     End Sub
 
+    ''' <summary>
+    ''' Starts a drag in any of the five edit boxes: the pressed box's screen becomes moZDS, and the
+    ''' press point with the screen's shifts and scale are kept for pbFileV_MouseMove to measure
+    ''' from.
+    ''' </summary>
+    Private Sub pbFileV_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbLogoV.MouseDown, pbIconV.MouseDown, pbFileV.MouseDown, pbInfoV.MouseDown, pbGBAV.MouseDown
+        If sender Is pbLogoV Then
+            moZDS = dsLogo
+        ElseIf sender Is pbIconV Then
+            moZDS = dsIcon
+        ElseIf sender Is pbFileV Then
+            moZDS = dsFile
+        ElseIf sender Is pbInfoV Then
+            moZDS = dsInfo
+        Else
+            moZDS = dsGBA
+        End If
+        moZDS.QuickDraw = True
+        mousePt = e.Location
+        pboxDragX = moZDS.iXShift
+        pboxDragY = moZDS.iYShift
+        pboxDragScale = moZDS.Scale
+        pboxMouseDwn = True
+    End Sub
+
     Private Sub pbFileV_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbLogoV.MouseLeave, pbIconV.MouseLeave, pbFileV.MouseLeave, pbInfoV.MouseLeave, pbGBAV.MouseLeave
         ' While a drag is active the move cursor stays even when the pointer leaves the box.
         If pboxMouseDwn = False Then
