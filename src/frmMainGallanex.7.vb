@@ -265,6 +265,12 @@ Partial Public Class frmMainGallanex
     End Sub
 
     Private Sub PreviewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewWindowToolStripMenuItem.Click
+        Dim frm As New frmPreview
+        frm.pbLogo.Image = dsLogo.getDSScreen
+        frm.pbIcon.Image = dsIcon.getDSScreen
+        frm.pbFile.Image = dsFile.getDSScreen
+        frm.pbInfo.Image = dsInfo.getDSScreen
+        frm.Show(Me)
     End Sub
 
 #End Region
