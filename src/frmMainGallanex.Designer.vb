@@ -19,6 +19,7 @@ Partial Class frmMainGallanex
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainGallanex))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.mnuLang = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuEng = New System.Windows.Forms.ToolStripMenuItem
@@ -474,6 +475,7 @@ Partial Class frmMainGallanex
         Me.mnuLang.Name = "mnuLang"
         Me.mnuLang.Size = New System.Drawing.Size(71, 20)
         Me.mnuLang.Text = "Language"
+        resources.ApplyResources(Me.mnuLang, "mnuLang")
         '
         'mnuEng
         '
@@ -492,12 +494,14 @@ Partial Class frmMainGallanex
         Me.PreviewWindowToolStripMenuItem.Name = "PreviewWindowToolStripMenuItem"
         Me.PreviewWindowToolStripMenuItem.Size = New System.Drawing.Size(104, 20)
         Me.PreviewWindowToolStripMenuItem.Text = "Preview Window"
+        resources.ApplyResources(Me.PreviewWindowToolStripMenuItem, "PreviewWindowToolStripMenuItem")
         '
         'mnuAbout
         '
         Me.mnuAbout.Name = "mnuAbout"
         Me.mnuAbout.Size = New System.Drawing.Size(52, 20)
         Me.mnuAbout.Text = "About"
+        resources.ApplyResources(Me.mnuAbout, "mnuAbout")
         '
         'TabControl1
         '
@@ -525,6 +529,7 @@ Partial Class frmMainGallanex
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(280, 500)
         Me.GroupBox7.Text = "Preview (click a screen to edit it)"
+        resources.ApplyResources(Me.GroupBox7, "GroupBox7")
         '
         'pbLogo
         '
@@ -580,6 +585,7 @@ Partial Class frmMainGallanex
         Me.rbSideA.Size = New System.Drawing.Size(200, 17)
         Me.rbSideA.TabStop = True
         Me.rbSideA.Text = "Logo && Icon screens"
+        resources.ApplyResources(Me.rbSideA, "rbSideA")
         '
         'rbSideB
         '
@@ -588,6 +594,7 @@ Partial Class frmMainGallanex
         Me.rbSideB.Name = "rbSideB"
         Me.rbSideB.Size = New System.Drawing.Size(200, 17)
         Me.rbSideB.Text = "File && Info screens"
+        resources.ApplyResources(Me.rbSideB, "rbSideB")
         '
         'rbGBA
         '
@@ -596,6 +603,7 @@ Partial Class frmMainGallanex
         Me.rbGBA.Name = "rbGBA"
         Me.rbGBA.Size = New System.Drawing.Size(200, 17)
         Me.rbGBA.Text = "GBA frame"
+        resources.ApplyResources(Me.rbGBA, "rbGBA")
         '
         'Button1
         '
@@ -603,6 +611,7 @@ Partial Class frmMainGallanex
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(90, 26)
         Me.Button1.Text = "About"
+        resources.ApplyResources(Me.Button1, "Button1")
         '
         'link_pay
         '
@@ -611,6 +620,7 @@ Partial Class frmMainGallanex
         Me.link_pay.Name = "link_pay"
         Me.link_pay.Size = New System.Drawing.Size(120, 13)
         Me.link_pay.Text = "Donate to the author"
+        resources.ApplyResources(Me.link_pay, "link_pay")
         '
         'tbLogoScreen
         '
@@ -627,6 +637,7 @@ Partial Class frmMainGallanex
         Me.tbLogoScreen.Name = "tbLogoScreen"
         Me.tbLogoScreen.Size = New System.Drawing.Size(692, 626)
         Me.tbLogoScreen.Text = "Logo screen"
+        resources.ApplyResources(Me.tbLogoScreen, "tbLogoScreen")
         '
         'tbIconScreen
         '
@@ -643,6 +654,7 @@ Partial Class frmMainGallanex
         Me.tbIconScreen.Name = "tbIconScreen"
         Me.tbIconScreen.Size = New System.Drawing.Size(692, 626)
         Me.tbIconScreen.Text = "Icon screen"
+        resources.ApplyResources(Me.tbIconScreen, "tbIconScreen")
         '
         'tbFileScreen
         '
@@ -659,6 +671,7 @@ Partial Class frmMainGallanex
         Me.tbFileScreen.Name = "tbFileScreen"
         Me.tbFileScreen.Size = New System.Drawing.Size(692, 626)
         Me.tbFileScreen.Text = "File screen"
+        resources.ApplyResources(Me.tbFileScreen, "tbFileScreen")
         '
         'tbInfoScreen
         '
@@ -675,6 +688,7 @@ Partial Class frmMainGallanex
         Me.tbInfoScreen.Name = "tbInfoScreen"
         Me.tbInfoScreen.Size = New System.Drawing.Size(692, 626)
         Me.tbInfoScreen.Text = "Info screen"
+        resources.ApplyResources(Me.tbInfoScreen, "tbInfoScreen")
         '
         'tbGBA
         '
@@ -690,6 +704,7 @@ Partial Class frmMainGallanex
         Me.tbGBA.Name = "tbGBA"
         Me.tbGBA.Size = New System.Drawing.Size(692, 626)
         Me.tbGBA.Text = "GBA frame"
+        resources.ApplyResources(Me.tbGBA, "tbGBA")
         '
         'tbExport
         '
@@ -700,6 +715,7 @@ Partial Class frmMainGallanex
         Me.tbExport.Name = "tbExport"
         Me.tbExport.Size = New System.Drawing.Size(692, 626)
         Me.tbExport.Text = "Export"
+        resources.ApplyResources(Me.tbExport, "tbExport")
         '
         'pbLogoV
         '
@@ -729,6 +745,7 @@ Partial Class frmMainGallanex
         Me.lblShiftInfo_Logo.Name = "lblShiftInfo_Logo"
         Me.lblShiftInfo_Logo.Size = New System.Drawing.Size(36, 13)
         Me.lblShiftInfo_Logo.Text = "Shift:"
+        resources.ApplyResources(Me.lblShiftInfo_Logo, "lblShiftInfo_Logo")
         '
         'lblShift_Logo
         '
@@ -744,6 +761,7 @@ Partial Class frmMainGallanex
         Me.lblScaleInfo_Logo.Name = "lblScaleInfo_Logo"
         Me.lblScaleInfo_Logo.Size = New System.Drawing.Size(37, 13)
         Me.lblScaleInfo_Logo.Text = "Scale:"
+        resources.ApplyResources(Me.lblScaleInfo_Logo, "lblScaleInfo_Logo")
         '
         'lblScale_Logo
         '
@@ -784,6 +802,7 @@ Partial Class frmMainGallanex
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Size = New System.Drawing.Size(672, 368)
         Me.TabPage3.Text = "Picture"
+        resources.ApplyResources(Me.TabPage3, "TabPage3")
         '
         'TabPage11
         '
@@ -798,6 +817,7 @@ Partial Class frmMainGallanex
         Me.TabPage11.Name = "TabPage11"
         Me.TabPage11.Size = New System.Drawing.Size(672, 368)
         Me.TabPage11.Text = "Mask"
+        resources.ApplyResources(Me.TabPage11, "TabPage11")
         '
         'TabPage13
         '
@@ -807,6 +827,7 @@ Partial Class frmMainGallanex
         Me.TabPage13.Name = "TabPage13"
         Me.TabPage13.Size = New System.Drawing.Size(672, 368)
         Me.TabPage13.Text = "Text colour"
+        resources.ApplyResources(Me.TabPage13, "TabPage13")
         '
         'cbLink_Logo
         '
@@ -816,6 +837,7 @@ Partial Class frmMainGallanex
         Me.cbLink_Logo.Size = New System.Drawing.Size(260, 17)
         Me.cbLink_Logo.Text = "Link the Icon screen to this picture"
         Me.cbLink_Logo.Visible = False
+        resources.ApplyResources(Me.cbLink_Logo, "cbLink_Logo")
         '
         'gpImg_Logo
         '
@@ -827,6 +849,7 @@ Partial Class frmMainGallanex
         Me.gpImg_Logo.Name = "gpImg_Logo"
         Me.gpImg_Logo.Size = New System.Drawing.Size(660, 52)
         Me.gpImg_Logo.Text = "Picture file"
+        resources.ApplyResources(Me.gpImg_Logo, "gpImg_Logo")
         '
         'Label5
         '
@@ -835,6 +858,7 @@ Partial Class frmMainGallanex
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(34, 13)
         Me.Label5.Text = "File:"
+        resources.ApplyResources(Me.Label5, "Label5")
         '
         'txtImgPath_Logo
         '
@@ -848,6 +872,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_Logo.Name = "btnLoadImg_Logo"
         Me.btnLoadImg_Logo.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_Logo.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_Logo, "btnLoadImg_Logo")
         '
         'btnClearImg_Logo
         '
@@ -855,6 +880,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_Logo.Name = "btnClearImg_Logo"
         Me.btnClearImg_Logo.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_Logo.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_Logo, "btnClearImg_Logo")
         '
         'Label4
         '
@@ -863,6 +889,7 @@ Partial Class frmMainGallanex
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(64, 13)
         Me.Label4.Text = "Size mode:"
+        resources.ApplyResources(Me.Label4, "Label4")
         '
         'cbSizeMLogo
         '
@@ -879,6 +906,7 @@ Partial Class frmMainGallanex
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(112, 13)
         Me.Label1.Text = "Background colour:"
+        resources.ApplyResources(Me.Label1, "Label1")
         '
         'lblBG_Logo
         '
@@ -896,6 +924,7 @@ Partial Class frmMainGallanex
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(64, 13)
         Me.Label3.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label3, "Label3")
         '
         'sbScale_Logo
         '
@@ -930,6 +959,7 @@ Partial Class frmMainGallanex
         Me.GroupBox11.Name = "GroupBox11"
         Me.GroupBox11.Size = New System.Drawing.Size(120, 120)
         Me.GroupBox11.Text = "Alignment"
+        resources.ApplyResources(Me.GroupBox11, "GroupBox11")
         '
         'btnTopLeft_Logo
         '
@@ -937,6 +967,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_Logo.Name = "btnTopLeft_Logo"
         Me.btnTopLeft_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_Logo.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_Logo, "btnTopLeft_Logo")
         '
         'btnTopCenter_Logo
         '
@@ -944,6 +975,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_Logo.Name = "btnTopCenter_Logo"
         Me.btnTopCenter_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_Logo.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_Logo, "btnTopCenter_Logo")
         '
         'btnTopRight_Logo
         '
@@ -951,6 +983,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_Logo.Name = "btnTopRight_Logo"
         Me.btnTopRight_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_Logo.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_Logo, "btnTopRight_Logo")
         '
         'btnMidLeft_Logo
         '
@@ -958,6 +991,7 @@ Partial Class frmMainGallanex
         Me.btnMidLeft_Logo.Name = "btnMidLeft_Logo"
         Me.btnMidLeft_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnMidLeft_Logo.Text = "L"
+        resources.ApplyResources(Me.btnMidLeft_Logo, "btnMidLeft_Logo")
         '
         'btnMidCenter_Logo
         '
@@ -965,6 +999,7 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_Logo.Name = "btnMidCenter_Logo"
         Me.btnMidCenter_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnMidCenter_Logo.Text = "C"
+        resources.ApplyResources(Me.btnMidCenter_Logo, "btnMidCenter_Logo")
         '
         'btnMidRight_Logo
         '
@@ -972,6 +1007,7 @@ Partial Class frmMainGallanex
         Me.btnMidRight_Logo.Name = "btnMidRight_Logo"
         Me.btnMidRight_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnMidRight_Logo.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_Logo, "btnMidRight_Logo")
         '
         'btnBottomLeft_Logo
         '
@@ -979,6 +1015,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_Logo.Name = "btnBottomLeft_Logo"
         Me.btnBottomLeft_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_Logo.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_Logo, "btnBottomLeft_Logo")
         '
         'btnBottomCenter_Logo
         '
@@ -986,6 +1023,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_Logo.Name = "btnBottomCenter_Logo"
         Me.btnBottomCenter_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_Logo.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_Logo, "btnBottomCenter_Logo")
         '
         'btnBottomRight_Logo
         '
@@ -993,6 +1031,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_Logo.Name = "btnBottomRight_Logo"
         Me.btnBottomRight_Logo.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_Logo.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_Logo, "btnBottomRight_Logo")
         '
         'cbMask_Logo
         '
@@ -1001,6 +1040,7 @@ Partial Class frmMainGallanex
         Me.cbMask_Logo.Name = "cbMask_Logo"
         Me.cbMask_Logo.Size = New System.Drawing.Size(200, 17)
         Me.cbMask_Logo.Text = "Draw a mask over the picture"
+        resources.ApplyResources(Me.cbMask_Logo, "cbMask_Logo")
         '
         'Label70
         '
@@ -1009,6 +1049,7 @@ Partial Class frmMainGallanex
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(76, 13)
         Me.Label70.Text = "Mask colour:"
+        resources.ApplyResources(Me.Label70, "Label70")
         '
         'lblMask_Logo
         '
@@ -1026,6 +1067,7 @@ Partial Class frmMainGallanex
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(82, 13)
         Me.Label66.Text = "Transparency:"
+        resources.ApplyResources(Me.Label66, "Label66")
         '
         'sbMaskTrans_Logo
         '
@@ -1043,6 +1085,7 @@ Partial Class frmMainGallanex
         Me.Label68.Name = "Label68"
         Me.Label68.Size = New System.Drawing.Size(82, 13)
         Me.Label68.Text = "Mask opacity:"
+        resources.ApplyResources(Me.Label68, "Label68")
         '
         'lblMaskTrans_Logo
         '
@@ -1080,6 +1123,7 @@ Partial Class frmMainGallanex
         Me.lblShiftInfo_Icon.Name = "lblShiftInfo_Icon"
         Me.lblShiftInfo_Icon.Size = New System.Drawing.Size(36, 13)
         Me.lblShiftInfo_Icon.Text = "Shift:"
+        resources.ApplyResources(Me.lblShiftInfo_Icon, "lblShiftInfo_Icon")
         '
         'lblShift_Icon
         '
@@ -1095,6 +1139,7 @@ Partial Class frmMainGallanex
         Me.lblScaleInfo_Icon.Name = "lblScaleInfo_Icon"
         Me.lblScaleInfo_Icon.Size = New System.Drawing.Size(37, 13)
         Me.lblScaleInfo_Icon.Text = "Scale:"
+        resources.ApplyResources(Me.lblScaleInfo_Icon, "lblScaleInfo_Icon")
         '
         'lblScale_Icon
         '
@@ -1138,6 +1183,7 @@ Partial Class frmMainGallanex
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Size = New System.Drawing.Size(672, 368)
         Me.TabPage1.Text = "Icon screen"
+        resources.ApplyResources(Me.TabPage1, "TabPage1")
         '
         'TabPage2
         '
@@ -1172,6 +1218,7 @@ Partial Class frmMainGallanex
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Size = New System.Drawing.Size(672, 368)
         Me.TabPage2.Text = "Game icon"
+        resources.ApplyResources(Me.TabPage2, "TabPage2")
         '
         'TabPage4
         '
@@ -1206,6 +1253,7 @@ Partial Class frmMainGallanex
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Size = New System.Drawing.Size(672, 368)
         Me.TabPage4.Text = "Media icon"
+        resources.ApplyResources(Me.TabPage4, "TabPage4")
         '
         'TabPage5
         '
@@ -1240,6 +1288,7 @@ Partial Class frmMainGallanex
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Size = New System.Drawing.Size(672, 368)
         Me.TabPage5.Text = "Slot-2 icon"
+        resources.ApplyResources(Me.TabPage5, "TabPage5")
         '
         'TabPage10
         '
@@ -1254,6 +1303,7 @@ Partial Class frmMainGallanex
         Me.TabPage10.Name = "TabPage10"
         Me.TabPage10.Size = New System.Drawing.Size(672, 368)
         Me.TabPage10.Text = "Mask"
+        resources.ApplyResources(Me.TabPage10, "TabPage10")
         '
         'TabPage14
         '
@@ -1269,6 +1319,7 @@ Partial Class frmMainGallanex
         Me.TabPage14.Name = "TabPage14"
         Me.TabPage14.Size = New System.Drawing.Size(672, 368)
         Me.TabPage14.Text = "Colours"
+        resources.ApplyResources(Me.TabPage14, "TabPage14")
         '
         'cbLink_Icon
         '
@@ -1277,6 +1328,7 @@ Partial Class frmMainGallanex
         Me.cbLink_Icon.Name = "cbLink_Icon"
         Me.cbLink_Icon.Size = New System.Drawing.Size(260, 17)
         Me.cbLink_Icon.Text = "Linked to the Logo screen"
+        resources.ApplyResources(Me.cbLink_Icon, "cbLink_Icon")
         '
         'gpImg_Icon
         '
@@ -1288,6 +1340,7 @@ Partial Class frmMainGallanex
         Me.gpImg_Icon.Name = "gpImg_Icon"
         Me.gpImg_Icon.Size = New System.Drawing.Size(660, 52)
         Me.gpImg_Icon.Text = "Picture file"
+        resources.ApplyResources(Me.gpImg_Icon, "gpImg_Icon")
         '
         'Label6
         '
@@ -1296,6 +1349,7 @@ Partial Class frmMainGallanex
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(34, 13)
         Me.Label6.Text = "File:"
+        resources.ApplyResources(Me.Label6, "Label6")
         '
         'txtImgPath_Icon
         '
@@ -1309,6 +1363,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_Icon.Name = "btnLoadImg_Icon"
         Me.btnLoadImg_Icon.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_Icon.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_Icon, "btnLoadImg_Icon")
         '
         'btnClearImg_Icon
         '
@@ -1316,6 +1371,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_Icon.Name = "btnClearImg_Icon"
         Me.btnClearImg_Icon.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_Icon.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_Icon, "btnClearImg_Icon")
         '
         'Label12
         '
@@ -1324,6 +1380,7 @@ Partial Class frmMainGallanex
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(64, 13)
         Me.Label12.Text = "Size mode:"
+        resources.ApplyResources(Me.Label12, "Label12")
         '
         'cbSizeMIcon
         '
@@ -1340,6 +1397,7 @@ Partial Class frmMainGallanex
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(112, 13)
         Me.Label9.Text = "Background colour:"
+        resources.ApplyResources(Me.Label9, "Label9")
         '
         'lblBG_Icon
         '
@@ -1357,6 +1415,7 @@ Partial Class frmMainGallanex
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(64, 13)
         Me.Label14.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label14, "Label14")
         '
         'sbScale_Icon
         '
@@ -1391,6 +1450,7 @@ Partial Class frmMainGallanex
         Me.GroupBox10.Name = "GroupBox10"
         Me.GroupBox10.Size = New System.Drawing.Size(120, 120)
         Me.GroupBox10.Text = "Alignment"
+        resources.ApplyResources(Me.GroupBox10, "GroupBox10")
         '
         'btnTopLeft_Icon
         '
@@ -1398,6 +1458,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_Icon.Name = "btnTopLeft_Icon"
         Me.btnTopLeft_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_Icon.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_Icon, "btnTopLeft_Icon")
         '
         'btnTopCenter_Icon
         '
@@ -1405,6 +1466,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_Icon.Name = "btnTopCenter_Icon"
         Me.btnTopCenter_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_Icon.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_Icon, "btnTopCenter_Icon")
         '
         'btnTopRight_Icon
         '
@@ -1412,6 +1474,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_Icon.Name = "btnTopRight_Icon"
         Me.btnTopRight_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_Icon.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_Icon, "btnTopRight_Icon")
         '
         'btnMidLeft_Icon
         '
@@ -1419,6 +1482,7 @@ Partial Class frmMainGallanex
         Me.btnMidLeft_Icon.Name = "btnMidLeft_Icon"
         Me.btnMidLeft_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnMidLeft_Icon.Text = "L"
+        resources.ApplyResources(Me.btnMidLeft_Icon, "btnMidLeft_Icon")
         '
         'btnMidCenter_Icon
         '
@@ -1426,6 +1490,7 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_Icon.Name = "btnMidCenter_Icon"
         Me.btnMidCenter_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnMidCenter_Icon.Text = "C"
+        resources.ApplyResources(Me.btnMidCenter_Icon, "btnMidCenter_Icon")
         '
         'btnMidRight_Icon
         '
@@ -1433,6 +1498,7 @@ Partial Class frmMainGallanex
         Me.btnMidRight_Icon.Name = "btnMidRight_Icon"
         Me.btnMidRight_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnMidRight_Icon.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_Icon, "btnMidRight_Icon")
         '
         'btnBottomLeft_Icon
         '
@@ -1440,6 +1506,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_Icon.Name = "btnBottomLeft_Icon"
         Me.btnBottomLeft_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_Icon.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_Icon, "btnBottomLeft_Icon")
         '
         'btnBottomCenter_Icon
         '
@@ -1447,6 +1514,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_Icon.Name = "btnBottomCenter_Icon"
         Me.btnBottomCenter_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_Icon.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_Icon, "btnBottomCenter_Icon")
         '
         'btnBottomRight_Icon
         '
@@ -1454,6 +1522,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_Icon.Name = "btnBottomRight_Icon"
         Me.btnBottomRight_Icon.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_Icon.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_Icon, "btnBottomRight_Icon")
         '
         'cbMask_Icon
         '
@@ -1462,6 +1531,7 @@ Partial Class frmMainGallanex
         Me.cbMask_Icon.Name = "cbMask_Icon"
         Me.cbMask_Icon.Size = New System.Drawing.Size(200, 17)
         Me.cbMask_Icon.Text = "Draw a mask over the picture"
+        resources.ApplyResources(Me.cbMask_Icon, "cbMask_Icon")
         '
         'Label67
         '
@@ -1470,6 +1540,7 @@ Partial Class frmMainGallanex
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(76, 13)
         Me.Label67.Text = "Mask colour:"
+        resources.ApplyResources(Me.Label67, "Label67")
         '
         'lblMask_Icon
         '
@@ -1487,6 +1558,7 @@ Partial Class frmMainGallanex
         Me.Label63.Name = "Label63"
         Me.Label63.Size = New System.Drawing.Size(82, 13)
         Me.Label63.Text = "Transparency:"
+        resources.ApplyResources(Me.Label63, "Label63")
         '
         'sbMaskTrans_Icon
         '
@@ -1504,6 +1576,7 @@ Partial Class frmMainGallanex
         Me.Label65.Name = "Label65"
         Me.Label65.Size = New System.Drawing.Size(82, 13)
         Me.Label65.Text = "Mask opacity:"
+        resources.ApplyResources(Me.Label65, "Label65")
         '
         'lblMaskTrans_Icon
         '
@@ -1541,6 +1614,7 @@ Partial Class frmMainGallanex
         Me.lblShiftInfo_File.Name = "lblShiftInfo_File"
         Me.lblShiftInfo_File.Size = New System.Drawing.Size(36, 13)
         Me.lblShiftInfo_File.Text = "Shift:"
+        resources.ApplyResources(Me.lblShiftInfo_File, "lblShiftInfo_File")
         '
         'lblShift_File
         '
@@ -1556,6 +1630,7 @@ Partial Class frmMainGallanex
         Me.lblScaleInfo_File.Name = "lblScaleInfo_File"
         Me.lblScaleInfo_File.Size = New System.Drawing.Size(37, 13)
         Me.lblScaleInfo_File.Text = "Scale:"
+        resources.ApplyResources(Me.lblScaleInfo_File, "lblScaleInfo_File")
         '
         'lblScale_File
         '
@@ -1596,6 +1671,7 @@ Partial Class frmMainGallanex
         Me.TabPage6.Name = "TabPage6"
         Me.TabPage6.Size = New System.Drawing.Size(672, 368)
         Me.TabPage6.Text = "Picture"
+        resources.ApplyResources(Me.TabPage6, "TabPage6")
         '
         'TabPage8
         '
@@ -1610,6 +1686,7 @@ Partial Class frmMainGallanex
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Size = New System.Drawing.Size(672, 368)
         Me.TabPage8.Text = "Mask"
+        resources.ApplyResources(Me.TabPage8, "TabPage8")
         '
         'TabPage15
         '
@@ -1629,6 +1706,7 @@ Partial Class frmMainGallanex
         Me.TabPage15.Name = "TabPage15"
         Me.TabPage15.Size = New System.Drawing.Size(672, 368)
         Me.TabPage15.Text = "Colours"
+        resources.ApplyResources(Me.TabPage15, "TabPage15")
         '
         'cbLink_File
         '
@@ -1638,6 +1716,7 @@ Partial Class frmMainGallanex
         Me.cbLink_File.Size = New System.Drawing.Size(260, 17)
         Me.cbLink_File.Text = "Link the Info screen to this picture"
         Me.cbLink_File.Visible = False
+        resources.ApplyResources(Me.cbLink_File, "cbLink_File")
         '
         'gpImg_File
         '
@@ -1649,6 +1728,7 @@ Partial Class frmMainGallanex
         Me.gpImg_File.Name = "gpImg_File"
         Me.gpImg_File.Size = New System.Drawing.Size(660, 52)
         Me.gpImg_File.Text = "Picture file"
+        resources.ApplyResources(Me.gpImg_File, "gpImg_File")
         '
         'Label10
         '
@@ -1657,6 +1737,7 @@ Partial Class frmMainGallanex
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(34, 13)
         Me.Label10.Text = "File:"
+        resources.ApplyResources(Me.Label10, "Label10")
         '
         'txtImgPath_File
         '
@@ -1670,6 +1751,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_File.Name = "btnLoadImg_File"
         Me.btnLoadImg_File.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_File.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_File, "btnLoadImg_File")
         '
         'btnClearImg_File
         '
@@ -1677,6 +1759,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_File.Name = "btnClearImg_File"
         Me.btnClearImg_File.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_File.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_File, "btnClearImg_File")
         '
         'Label18
         '
@@ -1685,6 +1768,7 @@ Partial Class frmMainGallanex
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(64, 13)
         Me.Label18.Text = "Size mode:"
+        resources.ApplyResources(Me.Label18, "Label18")
         '
         'cbSizeMFile
         '
@@ -1701,6 +1785,7 @@ Partial Class frmMainGallanex
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(112, 13)
         Me.Label15.Text = "Background colour:"
+        resources.ApplyResources(Me.Label15, "Label15")
         '
         'lblBG_File
         '
@@ -1718,6 +1803,7 @@ Partial Class frmMainGallanex
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(64, 13)
         Me.Label20.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label20, "Label20")
         '
         'sbScale_File
         '
@@ -1752,6 +1838,7 @@ Partial Class frmMainGallanex
         Me.GroupBox12.Name = "GroupBox12"
         Me.GroupBox12.Size = New System.Drawing.Size(120, 120)
         Me.GroupBox12.Text = "Alignment"
+        resources.ApplyResources(Me.GroupBox12, "GroupBox12")
         '
         'btnTopLeft_File
         '
@@ -1759,6 +1846,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_File.Name = "btnTopLeft_File"
         Me.btnTopLeft_File.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_File.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_File, "btnTopLeft_File")
         '
         'btnTopCenter_File
         '
@@ -1766,6 +1854,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_File.Name = "btnTopCenter_File"
         Me.btnTopCenter_File.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_File.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_File, "btnTopCenter_File")
         '
         'btnTopRight_File
         '
@@ -1773,6 +1862,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_File.Name = "btnTopRight_File"
         Me.btnTopRight_File.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_File.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_File, "btnTopRight_File")
         '
         'btnMidLeft_File
         '
@@ -1780,6 +1870,7 @@ Partial Class frmMainGallanex
         Me.btnMidLeft_File.Name = "btnMidLeft_File"
         Me.btnMidLeft_File.Size = New System.Drawing.Size(32, 26)
         Me.btnMidLeft_File.Text = "L"
+        resources.ApplyResources(Me.btnMidLeft_File, "btnMidLeft_File")
         '
         'btnMidCenter_File
         '
@@ -1787,6 +1878,7 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_File.Name = "btnMidCenter_File"
         Me.btnMidCenter_File.Size = New System.Drawing.Size(32, 26)
         Me.btnMidCenter_File.Text = "C"
+        resources.ApplyResources(Me.btnMidCenter_File, "btnMidCenter_File")
         '
         'btnMidRight_Right
         '
@@ -1794,6 +1886,7 @@ Partial Class frmMainGallanex
         Me.btnMidRight_Right.Name = "btnMidRight_Right"
         Me.btnMidRight_Right.Size = New System.Drawing.Size(32, 26)
         Me.btnMidRight_Right.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_Right, "btnMidRight_Right")
         '
         'btnBottomLeft_File
         '
@@ -1801,6 +1894,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_File.Name = "btnBottomLeft_File"
         Me.btnBottomLeft_File.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_File.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_File, "btnBottomLeft_File")
         '
         'btnBottomCenter_File
         '
@@ -1808,6 +1902,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_File.Name = "btnBottomCenter_File"
         Me.btnBottomCenter_File.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_File.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_File, "btnBottomCenter_File")
         '
         'btnBottomRight_File
         '
@@ -1815,6 +1910,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_File.Name = "btnBottomRight_File"
         Me.btnBottomRight_File.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_File.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_File, "btnBottomRight_File")
         '
         'cbMask_File
         '
@@ -1823,6 +1919,7 @@ Partial Class frmMainGallanex
         Me.cbMask_File.Name = "cbMask_File"
         Me.cbMask_File.Size = New System.Drawing.Size(200, 17)
         Me.cbMask_File.Text = "Draw a mask over the picture"
+        resources.ApplyResources(Me.cbMask_File, "cbMask_File")
         '
         'Label51
         '
@@ -1831,6 +1928,7 @@ Partial Class frmMainGallanex
         Me.Label51.Name = "Label51"
         Me.Label51.Size = New System.Drawing.Size(76, 13)
         Me.Label51.Text = "Mask colour:"
+        resources.ApplyResources(Me.Label51, "Label51")
         '
         'lblMask_File
         '
@@ -1848,6 +1946,7 @@ Partial Class frmMainGallanex
         Me.Label59.Name = "Label59"
         Me.Label59.Size = New System.Drawing.Size(82, 13)
         Me.Label59.Text = "Transparency:"
+        resources.ApplyResources(Me.Label59, "Label59")
         '
         'sbMaskTrans_File
         '
@@ -1865,6 +1964,7 @@ Partial Class frmMainGallanex
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(82, 13)
         Me.Label58.Text = "Mask opacity:"
+        resources.ApplyResources(Me.Label58, "Label58")
         '
         'lblMaskTrans_File
         '
@@ -1902,6 +2002,7 @@ Partial Class frmMainGallanex
         Me.lblShiftInfo_Info.Name = "lblShiftInfo_Info"
         Me.lblShiftInfo_Info.Size = New System.Drawing.Size(36, 13)
         Me.lblShiftInfo_Info.Text = "Shift:"
+        resources.ApplyResources(Me.lblShiftInfo_Info, "lblShiftInfo_Info")
         '
         'lblShift_Info
         '
@@ -1917,6 +2018,7 @@ Partial Class frmMainGallanex
         Me.lblScaleInfo_Info.Name = "lblScaleInfo_Info"
         Me.lblScaleInfo_Info.Size = New System.Drawing.Size(37, 13)
         Me.lblScaleInfo_Info.Text = "Scale:"
+        resources.ApplyResources(Me.lblScaleInfo_Info, "lblScaleInfo_Info")
         '
         'lblScale_Info
         '
@@ -1957,6 +2059,7 @@ Partial Class frmMainGallanex
         Me.TabPage7.Name = "TabPage7"
         Me.TabPage7.Size = New System.Drawing.Size(672, 368)
         Me.TabPage7.Text = "Picture"
+        resources.ApplyResources(Me.TabPage7, "TabPage7")
         '
         'TabPage9
         '
@@ -1971,6 +2074,7 @@ Partial Class frmMainGallanex
         Me.TabPage9.Name = "TabPage9"
         Me.TabPage9.Size = New System.Drawing.Size(672, 368)
         Me.TabPage9.Text = "Mask"
+        resources.ApplyResources(Me.TabPage9, "TabPage9")
         '
         'TabPage12
         '
@@ -1982,6 +2086,7 @@ Partial Class frmMainGallanex
         Me.TabPage12.Name = "TabPage12"
         Me.TabPage12.Size = New System.Drawing.Size(672, 368)
         Me.TabPage12.Text = "Colours"
+        resources.ApplyResources(Me.TabPage12, "TabPage12")
         '
         'cbLink_Info
         '
@@ -1990,6 +2095,7 @@ Partial Class frmMainGallanex
         Me.cbLink_Info.Name = "cbLink_Info"
         Me.cbLink_Info.Size = New System.Drawing.Size(260, 17)
         Me.cbLink_Info.Text = "Linked to the File screen"
+        resources.ApplyResources(Me.cbLink_Info, "cbLink_Info")
         '
         'gpImg_Info
         '
@@ -2001,6 +2107,7 @@ Partial Class frmMainGallanex
         Me.gpImg_Info.Name = "gpImg_Info"
         Me.gpImg_Info.Size = New System.Drawing.Size(660, 52)
         Me.gpImg_Info.Text = "Picture file"
+        resources.ApplyResources(Me.gpImg_Info, "gpImg_Info")
         '
         'Label11
         '
@@ -2009,6 +2116,7 @@ Partial Class frmMainGallanex
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(34, 13)
         Me.Label11.Text = "File:"
+        resources.ApplyResources(Me.Label11, "Label11")
         '
         'txtImgPath_Info
         '
@@ -2022,6 +2130,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_Info.Name = "btnLoadImg_Info"
         Me.btnLoadImg_Info.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_Info.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_Info, "btnLoadImg_Info")
         '
         'btnClearImg_Info
         '
@@ -2029,6 +2138,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_Info.Name = "btnClearImg_Info"
         Me.btnClearImg_Info.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_Info.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_Info, "btnClearImg_Info")
         '
         'Label24
         '
@@ -2037,6 +2147,7 @@ Partial Class frmMainGallanex
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(64, 13)
         Me.Label24.Text = "Size mode:"
+        resources.ApplyResources(Me.Label24, "Label24")
         '
         'cbSizeMInfo
         '
@@ -2053,6 +2164,7 @@ Partial Class frmMainGallanex
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(112, 13)
         Me.Label21.Text = "Background colour:"
+        resources.ApplyResources(Me.Label21, "Label21")
         '
         'lblBG_Info
         '
@@ -2070,6 +2182,7 @@ Partial Class frmMainGallanex
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(64, 13)
         Me.Label26.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label26, "Label26")
         '
         'sbScale_Info
         '
@@ -2104,6 +2217,7 @@ Partial Class frmMainGallanex
         Me.GroupBox13.Name = "GroupBox13"
         Me.GroupBox13.Size = New System.Drawing.Size(120, 120)
         Me.GroupBox13.Text = "Alignment"
+        resources.ApplyResources(Me.GroupBox13, "GroupBox13")
         '
         'btnTopLeft_Info
         '
@@ -2111,6 +2225,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_Info.Name = "btnTopLeft_Info"
         Me.btnTopLeft_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_Info.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_Info, "btnTopLeft_Info")
         '
         'btnTopCenter_Info
         '
@@ -2118,6 +2233,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_Info.Name = "btnTopCenter_Info"
         Me.btnTopCenter_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_Info.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_Info, "btnTopCenter_Info")
         '
         'btnTopRight_Info
         '
@@ -2125,6 +2241,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_Info.Name = "btnTopRight_Info"
         Me.btnTopRight_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_Info.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_Info, "btnTopRight_Info")
         '
         'btnMidLeft_Info
         '
@@ -2132,6 +2249,7 @@ Partial Class frmMainGallanex
         Me.btnMidLeft_Info.Name = "btnMidLeft_Info"
         Me.btnMidLeft_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnMidLeft_Info.Text = "L"
+        resources.ApplyResources(Me.btnMidLeft_Info, "btnMidLeft_Info")
         '
         'btnMidCenter_Info
         '
@@ -2139,6 +2257,7 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_Info.Name = "btnMidCenter_Info"
         Me.btnMidCenter_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnMidCenter_Info.Text = "C"
+        resources.ApplyResources(Me.btnMidCenter_Info, "btnMidCenter_Info")
         '
         'btnMidRight_Info
         '
@@ -2146,6 +2265,7 @@ Partial Class frmMainGallanex
         Me.btnMidRight_Info.Name = "btnMidRight_Info"
         Me.btnMidRight_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnMidRight_Info.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_Info, "btnMidRight_Info")
         '
         'btnBottomLeft_Info
         '
@@ -2153,6 +2273,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_Info.Name = "btnBottomLeft_Info"
         Me.btnBottomLeft_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_Info.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_Info, "btnBottomLeft_Info")
         '
         'btnBottomCenter_Info
         '
@@ -2160,6 +2281,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_Info.Name = "btnBottomCenter_Info"
         Me.btnBottomCenter_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_Info.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_Info, "btnBottomCenter_Info")
         '
         'btnBottomRight_Info
         '
@@ -2167,6 +2289,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_Info.Name = "btnBottomRight_Info"
         Me.btnBottomRight_Info.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_Info.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_Info, "btnBottomRight_Info")
         '
         'cbMask_Info
         '
@@ -2175,6 +2298,7 @@ Partial Class frmMainGallanex
         Me.cbMask_Info.Name = "cbMask_Info"
         Me.cbMask_Info.Size = New System.Drawing.Size(200, 17)
         Me.cbMask_Info.Text = "Draw a mask over the picture"
+        resources.ApplyResources(Me.cbMask_Info, "cbMask_Info")
         '
         'Label64
         '
@@ -2183,6 +2307,7 @@ Partial Class frmMainGallanex
         Me.Label64.Name = "Label64"
         Me.Label64.Size = New System.Drawing.Size(76, 13)
         Me.Label64.Text = "Mask colour:"
+        resources.ApplyResources(Me.Label64, "Label64")
         '
         'lblMask_Info
         '
@@ -2200,6 +2325,7 @@ Partial Class frmMainGallanex
         Me.Label61.Name = "Label61"
         Me.Label61.Size = New System.Drawing.Size(82, 13)
         Me.Label61.Text = "Transparency:"
+        resources.ApplyResources(Me.Label61, "Label61")
         '
         'sbMaskTrans_Info
         '
@@ -2217,6 +2343,7 @@ Partial Class frmMainGallanex
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(82, 13)
         Me.Label62.Text = "Mask opacity:"
+        resources.ApplyResources(Me.Label62, "Label62")
         '
         'lblMaskTrans_Info
         '
@@ -2254,6 +2381,7 @@ Partial Class frmMainGallanex
         Me.lblShiftInfo_GBA.Name = "lblShiftInfo_GBA"
         Me.lblShiftInfo_GBA.Size = New System.Drawing.Size(36, 13)
         Me.lblShiftInfo_GBA.Text = "Shift:"
+        resources.ApplyResources(Me.lblShiftInfo_GBA, "lblShiftInfo_GBA")
         '
         'lblShift_GBA
         '
@@ -2269,6 +2397,7 @@ Partial Class frmMainGallanex
         Me.lblScaleInfo_GBA.Name = "lblScaleInfo_GBA"
         Me.lblScaleInfo_GBA.Size = New System.Drawing.Size(37, 13)
         Me.lblScaleInfo_GBA.Text = "Scale:"
+        resources.ApplyResources(Me.lblScaleInfo_GBA, "lblScaleInfo_GBA")
         '
         'lblScale_GBA
         '
@@ -2308,6 +2437,7 @@ Partial Class frmMainGallanex
         Me.TabPage18.Name = "TabPage18"
         Me.TabPage18.Size = New System.Drawing.Size(672, 368)
         Me.TabPage18.Text = "Picture"
+        resources.ApplyResources(Me.TabPage18, "TabPage18")
         '
         'TabPage17
         '
@@ -2322,6 +2452,7 @@ Partial Class frmMainGallanex
         Me.TabPage17.Name = "TabPage17"
         Me.TabPage17.Size = New System.Drawing.Size(672, 368)
         Me.TabPage17.Text = "Mask"
+        resources.ApplyResources(Me.TabPage17, "TabPage17")
         '
         'gpImg_GBA
         '
@@ -2333,6 +2464,7 @@ Partial Class frmMainGallanex
         Me.gpImg_GBA.Name = "gpImg_GBA"
         Me.gpImg_GBA.Size = New System.Drawing.Size(660, 52)
         Me.gpImg_GBA.Text = "Picture file"
+        resources.ApplyResources(Me.gpImg_GBA, "gpImg_GBA")
         '
         'Label2
         '
@@ -2341,6 +2473,7 @@ Partial Class frmMainGallanex
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(34, 13)
         Me.Label2.Text = "File:"
+        resources.ApplyResources(Me.Label2, "Label2")
         '
         'txtImgPath_GBA
         '
@@ -2354,6 +2487,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_GBA.Name = "btnLoadImg_GBA"
         Me.btnLoadImg_GBA.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_GBA.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_GBA, "btnLoadImg_GBA")
         '
         'btnClearImg_GBA
         '
@@ -2361,6 +2495,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_GBA.Name = "btnClearImg_GBA"
         Me.btnClearImg_GBA.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_GBA.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_GBA, "btnClearImg_GBA")
         '
         'Label78
         '
@@ -2369,6 +2504,7 @@ Partial Class frmMainGallanex
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(64, 13)
         Me.Label78.Text = "Size mode:"
+        resources.ApplyResources(Me.Label78, "Label78")
         '
         'cbSizeMGBA
         '
@@ -2385,6 +2521,7 @@ Partial Class frmMainGallanex
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(112, 13)
         Me.Label77.Text = "Background colour:"
+        resources.ApplyResources(Me.Label77, "Label77")
         '
         'lblBG_GBA
         '
@@ -2402,6 +2539,7 @@ Partial Class frmMainGallanex
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(64, 13)
         Me.Label76.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label76, "Label76")
         '
         'sbScale_GBA
         '
@@ -2436,6 +2574,7 @@ Partial Class frmMainGallanex
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(120, 120)
         Me.GroupBox9.Text = "Alignment"
+        resources.ApplyResources(Me.GroupBox9, "GroupBox9")
         '
         'btnTopLeft_GBA
         '
@@ -2443,6 +2582,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_GBA.Name = "btnTopLeft_GBA"
         Me.btnTopLeft_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_GBA.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_GBA, "btnTopLeft_GBA")
         '
         'btnTopCenter_GBA
         '
@@ -2450,6 +2590,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_GBA.Name = "btnTopCenter_GBA"
         Me.btnTopCenter_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_GBA.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_GBA, "btnTopCenter_GBA")
         '
         'btnTopRight_GBA
         '
@@ -2457,6 +2598,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_GBA.Name = "btnTopRight_GBA"
         Me.btnTopRight_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_GBA.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_GBA, "btnTopRight_GBA")
         '
         'btnMidLeft_GBA
         '
@@ -2464,6 +2606,7 @@ Partial Class frmMainGallanex
         Me.btnMidLeft_GBA.Name = "btnMidLeft_GBA"
         Me.btnMidLeft_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnMidLeft_GBA.Text = "L"
+        resources.ApplyResources(Me.btnMidLeft_GBA, "btnMidLeft_GBA")
         '
         'btnMidCenter_GBA
         '
@@ -2471,6 +2614,7 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_GBA.Name = "btnMidCenter_GBA"
         Me.btnMidCenter_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnMidCenter_GBA.Text = "C"
+        resources.ApplyResources(Me.btnMidCenter_GBA, "btnMidCenter_GBA")
         '
         'btnMidRight_GBA
         '
@@ -2478,6 +2622,7 @@ Partial Class frmMainGallanex
         Me.btnMidRight_GBA.Name = "btnMidRight_GBA"
         Me.btnMidRight_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnMidRight_GBA.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_GBA, "btnMidRight_GBA")
         '
         'btnBottomLeft_GBA
         '
@@ -2485,6 +2630,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_GBA.Name = "btnBottomLeft_GBA"
         Me.btnBottomLeft_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_GBA.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_GBA, "btnBottomLeft_GBA")
         '
         'btnBottomCenter_GBA
         '
@@ -2492,6 +2638,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_GBA.Name = "btnBottomCenter_GBA"
         Me.btnBottomCenter_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_GBA.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_GBA, "btnBottomCenter_GBA")
         '
         'btnBottomRight_GBA
         '
@@ -2499,6 +2646,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_GBA.Name = "btnBottomRight_GBA"
         Me.btnBottomRight_GBA.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_GBA.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_GBA, "btnBottomRight_GBA")
         '
         'cbMask_GBA
         '
@@ -2507,6 +2655,7 @@ Partial Class frmMainGallanex
         Me.cbMask_GBA.Name = "cbMask_GBA"
         Me.cbMask_GBA.Size = New System.Drawing.Size(200, 17)
         Me.cbMask_GBA.Text = "Draw a mask over the picture"
+        resources.ApplyResources(Me.cbMask_GBA, "cbMask_GBA")
         '
         'Label73
         '
@@ -2515,6 +2664,7 @@ Partial Class frmMainGallanex
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(76, 13)
         Me.Label73.Text = "Mask colour:"
+        resources.ApplyResources(Me.Label73, "Label73")
         '
         'lblMask_GBA
         '
@@ -2532,6 +2682,7 @@ Partial Class frmMainGallanex
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(82, 13)
         Me.Label69.Text = "Transparency:"
+        resources.ApplyResources(Me.Label69, "Label69")
         '
         'sbMaskTrans_GBA
         '
@@ -2549,6 +2700,7 @@ Partial Class frmMainGallanex
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(82, 13)
         Me.Label71.Text = "Mask opacity:"
+        resources.ApplyResources(Me.Label71, "Label71")
         '
         'lblMaskTrans_GBA
         '
@@ -2565,6 +2717,7 @@ Partial Class frmMainGallanex
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(34, 13)
         Me.Label8.Text = "File:"
+        resources.ApplyResources(Me.Label8, "Label8")
         '
         'txtImgPath_Ico01
         '
@@ -2578,6 +2731,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_Ico01.Name = "btnLoadImg_Ico01"
         Me.btnLoadImg_Ico01.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_Ico01.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_Ico01, "btnLoadImg_Ico01")
         '
         'btnClearImg_Ico01
         '
@@ -2585,6 +2739,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_Ico01.Name = "btnClearImg_Ico01"
         Me.btnClearImg_Ico01.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_Ico01.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_Ico01, "btnClearImg_Ico01")
         '
         'cbCrop_Ico01
         '
@@ -2593,6 +2748,7 @@ Partial Class frmMainGallanex
         Me.cbCrop_Ico01.Name = "cbCrop_Ico01"
         Me.cbCrop_Ico01.Size = New System.Drawing.Size(180, 17)
         Me.cbCrop_Ico01.Text = "Crop to the icon slot"
+        resources.ApplyResources(Me.cbCrop_Ico01, "cbCrop_Ico01")
         '
         'cbTrans_Ico01
         '
@@ -2601,6 +2757,7 @@ Partial Class frmMainGallanex
         Me.cbTrans_Ico01.Name = "cbTrans_Ico01"
         Me.cbTrans_Ico01.Size = New System.Drawing.Size(180, 17)
         Me.cbTrans_Ico01.Text = "Transparent background"
+        resources.ApplyResources(Me.cbTrans_Ico01, "cbTrans_Ico01")
         '
         'Label31
         '
@@ -2609,6 +2766,7 @@ Partial Class frmMainGallanex
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(112, 13)
         Me.Label31.Text = "Background colour:"
+        resources.ApplyResources(Me.Label31, "Label31")
         '
         'lblBG_Ico01
         '
@@ -2626,6 +2784,7 @@ Partial Class frmMainGallanex
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(64, 13)
         Me.Label32.Text = "Size mode:"
+        resources.ApplyResources(Me.Label32, "Label32")
         '
         'cbSizeMIco01
         '
@@ -2642,6 +2801,7 @@ Partial Class frmMainGallanex
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(64, 13)
         Me.Label33.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label33, "Label33")
         '
         'sbScale_Ico01
         '
@@ -2666,6 +2826,7 @@ Partial Class frmMainGallanex
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(82, 13)
         Me.Label34.Text = "Shift (X, Y):"
+        resources.ApplyResources(Me.Label34, "Label34")
         '
         'sbXShift_Ico01
         '
@@ -2693,6 +2854,7 @@ Partial Class frmMainGallanex
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(64, 13)
         Me.Label41.Text = "Alignment:"
+        resources.ApplyResources(Me.Label41, "Label41")
         '
         'btnTopLeft_Ico01
         '
@@ -2700,6 +2862,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_Ico01.Name = "btnTopLeft_Ico01"
         Me.btnTopLeft_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_Ico01.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_Ico01, "btnTopLeft_Ico01")
         '
         'btnTopCenter_Ico01
         '
@@ -2707,6 +2870,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_Ico01.Name = "btnTopCenter_Ico01"
         Me.btnTopCenter_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_Ico01.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_Ico01, "btnTopCenter_Ico01")
         '
         'btnTopRight_Ico01
         '
@@ -2714,6 +2878,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_Ico01.Name = "btnTopRight_Ico01"
         Me.btnTopRight_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_Ico01.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_Ico01, "btnTopRight_Ico01")
         '
         'btnMidLeft_Ico01
         '
@@ -2721,6 +2886,7 @@ Partial Class frmMainGallanex
         Me.btnMidLeft_Ico01.Name = "btnMidLeft_Ico01"
         Me.btnMidLeft_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnMidLeft_Ico01.Text = "L"
+        resources.ApplyResources(Me.btnMidLeft_Ico01, "btnMidLeft_Ico01")
         '
         'btnMidCenter_Ico01
         '
@@ -2728,6 +2894,7 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_Ico01.Name = "btnMidCenter_Ico01"
         Me.btnMidCenter_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnMidCenter_Ico01.Text = "C"
+        resources.ApplyResources(Me.btnMidCenter_Ico01, "btnMidCenter_Ico01")
         '
         'btnMidRight_Ico01
         '
@@ -2735,6 +2902,7 @@ Partial Class frmMainGallanex
         Me.btnMidRight_Ico01.Name = "btnMidRight_Ico01"
         Me.btnMidRight_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnMidRight_Ico01.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_Ico01, "btnMidRight_Ico01")
         '
         'btnBottomLeft_Ico01
         '
@@ -2742,6 +2910,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_Ico01.Name = "btnBottomLeft_Ico01"
         Me.btnBottomLeft_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_Ico01.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_Ico01, "btnBottomLeft_Ico01")
         '
         'btnBottomCenter_Ico01
         '
@@ -2749,6 +2918,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_Ico01.Name = "btnBottomCenter_Ico01"
         Me.btnBottomCenter_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_Ico01.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_Ico01, "btnBottomCenter_Ico01")
         '
         'btnBottomRight_Ico01
         '
@@ -2756,6 +2926,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_Ico01.Name = "btnBottomRight_Ico01"
         Me.btnBottomRight_Ico01.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_Ico01.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_Ico01, "btnBottomRight_Ico01")
         '
         'Label13
         '
@@ -2764,6 +2935,7 @@ Partial Class frmMainGallanex
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(34, 13)
         Me.Label13.Text = "File:"
+        resources.ApplyResources(Me.Label13, "Label13")
         '
         'txtImgPath_Ico02
         '
@@ -2777,6 +2949,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_Ico02.Name = "btnLoadImg_Ico02"
         Me.btnLoadImg_Ico02.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_Ico02.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_Ico02, "btnLoadImg_Ico02")
         '
         'btnClearImg_Ico02
         '
@@ -2784,6 +2957,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_Ico02.Name = "btnClearImg_Ico02"
         Me.btnClearImg_Ico02.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_Ico02.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_Ico02, "btnClearImg_Ico02")
         '
         'cbCrop_Ico02
         '
@@ -2792,6 +2966,7 @@ Partial Class frmMainGallanex
         Me.cbCrop_Ico02.Name = "cbCrop_Ico02"
         Me.cbCrop_Ico02.Size = New System.Drawing.Size(180, 17)
         Me.cbCrop_Ico02.Text = "Crop to the icon slot"
+        resources.ApplyResources(Me.cbCrop_Ico02, "cbCrop_Ico02")
         '
         'cbTrans_Ico02
         '
@@ -2800,6 +2975,7 @@ Partial Class frmMainGallanex
         Me.cbTrans_Ico02.Name = "cbTrans_Ico02"
         Me.cbTrans_Ico02.Size = New System.Drawing.Size(180, 17)
         Me.cbTrans_Ico02.Text = "Transparent background"
+        resources.ApplyResources(Me.cbTrans_Ico02, "cbTrans_Ico02")
         '
         'Label44
         '
@@ -2808,6 +2984,7 @@ Partial Class frmMainGallanex
         Me.Label44.Name = "Label44"
         Me.Label44.Size = New System.Drawing.Size(112, 13)
         Me.Label44.Text = "Background colour:"
+        resources.ApplyResources(Me.Label44, "Label44")
         '
         'lblBG_Ico02
         '
@@ -2825,6 +3002,7 @@ Partial Class frmMainGallanex
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(64, 13)
         Me.Label45.Text = "Size mode:"
+        resources.ApplyResources(Me.Label45, "Label45")
         '
         'cbSizeMIco02
         '
@@ -2841,6 +3019,7 @@ Partial Class frmMainGallanex
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(64, 13)
         Me.Label46.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label46, "Label46")
         '
         'sbScale_Ico02
         '
@@ -2865,6 +3044,7 @@ Partial Class frmMainGallanex
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(82, 13)
         Me.Label49.Text = "Shift (X, Y):"
+        resources.ApplyResources(Me.Label49, "Label49")
         '
         'sbXShift_Ico02
         '
@@ -2892,6 +3072,7 @@ Partial Class frmMainGallanex
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(64, 13)
         Me.Label50.Text = "Alignment:"
+        resources.ApplyResources(Me.Label50, "Label50")
         '
         'btnTopLeft_Ico02
         '
@@ -2899,6 +3080,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_Ico02.Name = "btnTopLeft_Ico02"
         Me.btnTopLeft_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_Ico02.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_Ico02, "btnTopLeft_Ico02")
         '
         'btnTopCenter_Ico02
         '
@@ -2906,6 +3088,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_Ico02.Name = "btnTopCenter_Ico02"
         Me.btnTopCenter_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_Ico02.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_Ico02, "btnTopCenter_Ico02")
         '
         'btnTopRight_Ico02
         '
@@ -2913,6 +3096,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_Ico02.Name = "btnTopRight_Ico02"
         Me.btnTopRight_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_Ico02.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_Ico02, "btnTopRight_Ico02")
         '
         'btnMiddleLeft_Ico02
         '
@@ -2920,6 +3104,7 @@ Partial Class frmMainGallanex
         Me.btnMiddleLeft_Ico02.Name = "btnMiddleLeft_Ico02"
         Me.btnMiddleLeft_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnMiddleLeft_Ico02.Text = "L"
+        resources.ApplyResources(Me.btnMiddleLeft_Ico02, "btnMiddleLeft_Ico02")
         '
         'btnMiddleCenter_Ico02
         '
@@ -2927,6 +3112,7 @@ Partial Class frmMainGallanex
         Me.btnMiddleCenter_Ico02.Name = "btnMiddleCenter_Ico02"
         Me.btnMiddleCenter_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnMiddleCenter_Ico02.Text = "C"
+        resources.ApplyResources(Me.btnMiddleCenter_Ico02, "btnMiddleCenter_Ico02")
         '
         'btnMiddleRight_Ico02
         '
@@ -2934,6 +3120,7 @@ Partial Class frmMainGallanex
         Me.btnMiddleRight_Ico02.Name = "btnMiddleRight_Ico02"
         Me.btnMiddleRight_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnMiddleRight_Ico02.Text = "R"
+        resources.ApplyResources(Me.btnMiddleRight_Ico02, "btnMiddleRight_Ico02")
         '
         'btnBottomLeft_Ico02
         '
@@ -2941,6 +3128,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_Ico02.Name = "btnBottomLeft_Ico02"
         Me.btnBottomLeft_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_Ico02.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_Ico02, "btnBottomLeft_Ico02")
         '
         'btnBottomCenter_Ico02
         '
@@ -2948,6 +3136,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_Ico02.Name = "btnBottomCenter_Ico02"
         Me.btnBottomCenter_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_Ico02.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_Ico02, "btnBottomCenter_Ico02")
         '
         'btnBottomRight_Ico02
         '
@@ -2955,6 +3144,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_Ico02.Name = "btnBottomRight_Ico02"
         Me.btnBottomRight_Ico02.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_Ico02.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_Ico02, "btnBottomRight_Ico02")
         '
         'Label16
         '
@@ -2963,6 +3153,7 @@ Partial Class frmMainGallanex
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(34, 13)
         Me.Label16.Text = "File:"
+        resources.ApplyResources(Me.Label16, "Label16")
         '
         'txtImgPath_Ico03
         '
@@ -2976,6 +3167,7 @@ Partial Class frmMainGallanex
         Me.btnLoadImg_Ico03.Name = "btnLoadImg_Ico03"
         Me.btnLoadImg_Ico03.Size = New System.Drawing.Size(85, 24)
         Me.btnLoadImg_Ico03.Text = "Load..."
+        resources.ApplyResources(Me.btnLoadImg_Ico03, "btnLoadImg_Ico03")
         '
         'btnClearImg_Ico03
         '
@@ -2983,6 +3175,7 @@ Partial Class frmMainGallanex
         Me.btnClearImg_Ico03.Name = "btnClearImg_Ico03"
         Me.btnClearImg_Ico03.Size = New System.Drawing.Size(85, 24)
         Me.btnClearImg_Ico03.Text = "Clear"
+        resources.ApplyResources(Me.btnClearImg_Ico03, "btnClearImg_Ico03")
         '
         'cbCrop_Ico03
         '
@@ -2991,6 +3184,7 @@ Partial Class frmMainGallanex
         Me.cbCrop_Ico03.Name = "cbCrop_Ico03"
         Me.cbCrop_Ico03.Size = New System.Drawing.Size(180, 17)
         Me.cbCrop_Ico03.Text = "Crop to the icon slot"
+        resources.ApplyResources(Me.cbCrop_Ico03, "cbCrop_Ico03")
         '
         'cbTrans_Ico03
         '
@@ -2999,6 +3193,7 @@ Partial Class frmMainGallanex
         Me.cbTrans_Ico03.Name = "cbTrans_Ico03"
         Me.cbTrans_Ico03.Size = New System.Drawing.Size(180, 17)
         Me.cbTrans_Ico03.Text = "Transparent background"
+        resources.ApplyResources(Me.cbTrans_Ico03, "cbTrans_Ico03")
         '
         'Label53
         '
@@ -3007,6 +3202,7 @@ Partial Class frmMainGallanex
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(112, 13)
         Me.Label53.Text = "Background colour:"
+        resources.ApplyResources(Me.Label53, "Label53")
         '
         'lblBG_Ico03
         '
@@ -3024,6 +3220,7 @@ Partial Class frmMainGallanex
         Me.Label54.Name = "Label54"
         Me.Label54.Size = New System.Drawing.Size(64, 13)
         Me.Label54.Text = "Size mode:"
+        resources.ApplyResources(Me.Label54, "Label54")
         '
         'cbSizeMIco03
         '
@@ -3040,6 +3237,7 @@ Partial Class frmMainGallanex
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(64, 13)
         Me.Label55.Text = "Scale (%):"
+        resources.ApplyResources(Me.Label55, "Label55")
         '
         'sbScale_Ico03
         '
@@ -3064,6 +3262,7 @@ Partial Class frmMainGallanex
         Me.Label56.Name = "Label56"
         Me.Label56.Size = New System.Drawing.Size(82, 13)
         Me.Label56.Text = "Shift (X, Y):"
+        resources.ApplyResources(Me.Label56, "Label56")
         '
         'sbXShift_Ico03
         '
@@ -3091,6 +3290,7 @@ Partial Class frmMainGallanex
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(64, 13)
         Me.Label57.Text = "Alignment:"
+        resources.ApplyResources(Me.Label57, "Label57")
         '
         'btnTopLeft_Ico03
         '
@@ -3098,6 +3298,7 @@ Partial Class frmMainGallanex
         Me.btnTopLeft_Ico03.Name = "btnTopLeft_Ico03"
         Me.btnTopLeft_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnTopLeft_Ico03.Text = "TL"
+        resources.ApplyResources(Me.btnTopLeft_Ico03, "btnTopLeft_Ico03")
         '
         'btnTopCenter_Ico03
         '
@@ -3105,6 +3306,7 @@ Partial Class frmMainGallanex
         Me.btnTopCenter_Ico03.Name = "btnTopCenter_Ico03"
         Me.btnTopCenter_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnTopCenter_Ico03.Text = "T"
+        resources.ApplyResources(Me.btnTopCenter_Ico03, "btnTopCenter_Ico03")
         '
         'btnTopRight_Ico03
         '
@@ -3112,6 +3314,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_Ico03.Name = "btnTopRight_Ico03"
         Me.btnTopRight_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnTopRight_Ico03.Text = "TR"
+        resources.ApplyResources(Me.btnTopRight_Ico03, "btnTopRight_Ico03")
         '
         'btnMiddleLeft_Ico03
         '
@@ -3119,6 +3322,7 @@ Partial Class frmMainGallanex
         Me.btnMiddleLeft_Ico03.Name = "btnMiddleLeft_Ico03"
         Me.btnMiddleLeft_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnMiddleLeft_Ico03.Text = "L"
+        resources.ApplyResources(Me.btnMiddleLeft_Ico03, "btnMiddleLeft_Ico03")
         '
         'btnMiddleCenter_Ico03
         '
@@ -3126,6 +3330,7 @@ Partial Class frmMainGallanex
         Me.btnMiddleCenter_Ico03.Name = "btnMiddleCenter_Ico03"
         Me.btnMiddleCenter_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnMiddleCenter_Ico03.Text = "C"
+        resources.ApplyResources(Me.btnMiddleCenter_Ico03, "btnMiddleCenter_Ico03")
         '
         'btnMiddleRight_Ico03
         '
@@ -3133,6 +3338,7 @@ Partial Class frmMainGallanex
         Me.btnMiddleRight_Ico03.Name = "btnMiddleRight_Ico03"
         Me.btnMiddleRight_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnMiddleRight_Ico03.Text = "R"
+        resources.ApplyResources(Me.btnMiddleRight_Ico03, "btnMiddleRight_Ico03")
         '
         'btnBottomLeft_Ico03
         '
@@ -3140,6 +3346,7 @@ Partial Class frmMainGallanex
         Me.btnBottomLeft_Ico03.Name = "btnBottomLeft_Ico03"
         Me.btnBottomLeft_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomLeft_Ico03.Text = "BL"
+        resources.ApplyResources(Me.btnBottomLeft_Ico03, "btnBottomLeft_Ico03")
         '
         'btnBottomCenter_Ico03
         '
@@ -3147,6 +3354,7 @@ Partial Class frmMainGallanex
         Me.btnBottomCenter_Ico03.Name = "btnBottomCenter_Ico03"
         Me.btnBottomCenter_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomCenter_Ico03.Text = "B"
+        resources.ApplyResources(Me.btnBottomCenter_Ico03, "btnBottomCenter_Ico03")
         '
         'btnBottomRight_Ico03
         '
@@ -3154,6 +3362,7 @@ Partial Class frmMainGallanex
         Me.btnBottomRight_Ico03.Name = "btnBottomRight_Ico03"
         Me.btnBottomRight_Ico03.Size = New System.Drawing.Size(32, 26)
         Me.btnBottomRight_Ico03.Text = "BR"
+        resources.ApplyResources(Me.btnBottomRight_Ico03, "btnBottomRight_Ico03")
         '
         'Label7
         '
@@ -3162,6 +3371,7 @@ Partial Class frmMainGallanex
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(70, 13)
         Me.Label7.Text = "Title text:"
+        resources.ApplyResources(Me.Label7, "Label7")
         '
         'lbl00
         '
@@ -3179,6 +3389,7 @@ Partial Class frmMainGallanex
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(76, 13)
         Me.Label27.Text = "Icon frames:"
+        resources.ApplyResources(Me.Label27, "Label27")
         '
         'lbl01
         '
@@ -3196,6 +3407,7 @@ Partial Class frmMainGallanex
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(82, 13)
         Me.Label28.Text = "Version text:"
+        resources.ApplyResources(Me.Label28, "Label28")
         '
         'lbl02
         '
@@ -3213,6 +3425,7 @@ Partial Class frmMainGallanex
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(82, 13)
         Me.Label29.Text = "Icon caption:"
+        resources.ApplyResources(Me.Label29, "Label29")
         '
         'lbl03
         '
@@ -3230,6 +3443,7 @@ Partial Class frmMainGallanex
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(70, 13)
         Me.Label30.Text = "Clock text:"
+        resources.ApplyResources(Me.Label30, "Label30")
         '
         'lbl04
         '
@@ -3247,6 +3461,7 @@ Partial Class frmMainGallanex
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(118, 13)
         Me.Label35.Text = "Selected item text:"
+        resources.ApplyResources(Me.Label35, "Label35")
         '
         'lbl05
         '
@@ -3264,6 +3479,7 @@ Partial Class frmMainGallanex
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(94, 13)
         Me.Label36.Text = "File name text:"
+        resources.ApplyResources(Me.Label36, "Label36")
         '
         'lbl06
         '
@@ -3281,6 +3497,7 @@ Partial Class frmMainGallanex
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(106, 13)
         Me.Label37.Text = "Folder name text:"
+        resources.ApplyResources(Me.Label37, "Label37")
         '
         'lbl07
         '
@@ -3298,6 +3515,7 @@ Partial Class frmMainGallanex
         Me.Label38.Name = "Label38"
         Me.Label38.Size = New System.Drawing.Size(100, 13)
         Me.Label38.Text = "Other item text:"
+        resources.ApplyResources(Me.Label38, "Label38")
         '
         'lbl08
         '
@@ -3315,6 +3533,7 @@ Partial Class frmMainGallanex
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(88, 13)
         Me.Label39.Text = "Highlight bar:"
+        resources.ApplyResources(Me.Label39, "Label39")
         '
         'lbl09
         '
@@ -3332,6 +3551,7 @@ Partial Class frmMainGallanex
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(70, 13)
         Me.Label40.Text = "Scroll bar:"
+        resources.ApplyResources(Me.Label40, "Label40")
         '
         'lbl10
         '
@@ -3349,6 +3569,7 @@ Partial Class frmMainGallanex
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(64, 13)
         Me.Label47.Text = "Date text:"
+        resources.ApplyResources(Me.Label47, "Label47")
         '
         'lbl11
         '
@@ -3366,6 +3587,7 @@ Partial Class frmMainGallanex
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(82, 13)
         Me.Label48.Text = "Credits text:"
+        resources.ApplyResources(Me.Label48, "Label48")
         '
         'lbl12
         '
@@ -3395,6 +3617,7 @@ Partial Class frmMainGallanex
         Me.gpBoxExpR4TCTheme.Name = "gpBoxExpR4TCTheme"
         Me.gpBoxExpR4TCTheme.Size = New System.Drawing.Size(676, 250)
         Me.gpBoxExpR4TCTheme.Text = "Export theme"
+        resources.ApplyResources(Me.gpBoxExpR4TCTheme, "gpBoxExpR4TCTheme")
         '
         'Label17
         '
@@ -3403,6 +3626,7 @@ Partial Class frmMainGallanex
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(88, 13)
         Me.Label17.Text = "Export folder:"
+        resources.ApplyResources(Me.Label17, "Label17")
         '
         'txtExportPath
         '
@@ -3416,6 +3640,7 @@ Partial Class frmMainGallanex
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(110, 24)
         Me.Button3.Text = "Browse..."
+        resources.ApplyResources(Me.Button3, "Button3")
         '
         'Label19
         '
@@ -3424,6 +3649,7 @@ Partial Class frmMainGallanex
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(40, 13)
         Me.Label19.Text = "Files:"
+        resources.ApplyResources(Me.Label19, "Label19")
         '
         'cbExptBMP
         '
@@ -3434,6 +3660,7 @@ Partial Class frmMainGallanex
         Me.cbExptBMP.Name = "cbExptBMP"
         Me.cbExptBMP.Size = New System.Drawing.Size(120, 17)
         Me.cbExptBMP.Text = "Screen bitmaps"
+        resources.ApplyResources(Me.cbExptBMP, "cbExptBMP")
         '
         'cbExptINI
         '
@@ -3470,6 +3697,7 @@ Partial Class frmMainGallanex
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(82, 13)
         Me.Label23.Text = "Bitmap depth:"
+        resources.ApplyResources(Me.Label23, "Label23")
         '
         'cbExportBit
         '
@@ -3477,6 +3705,7 @@ Partial Class frmMainGallanex
         Me.cbExportBit.Items.AddRange(New Object() {"24 bit", "16 bit RGB555", "16 bit RGB565"})
         Me.cbExportBit.Location = New System.Drawing.Point(110, 90)
         Me.cbExportBit.Name = "cbExportBit"
+        Me.cbExportBit.SelectedIndex = 0
         Me.cbExportBit.Size = New System.Drawing.Size(160, 21)
         '
         'GroupBox5
@@ -3487,6 +3716,7 @@ Partial Class frmMainGallanex
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(650, 50)
         Me.GroupBox5.Text = "Preview.png style"
+        resources.ApplyResources(Me.GroupBox5, "GroupBox5")
         '
         'rbPrevStyle1
         '
@@ -3497,6 +3727,7 @@ Partial Class frmMainGallanex
         Me.rbPrevStyle1.Size = New System.Drawing.Size(200, 17)
         Me.rbPrevStyle1.TabStop = True
         Me.rbPrevStyle1.Text = "Style 1: the four screens"
+        resources.ApplyResources(Me.rbPrevStyle1, "rbPrevStyle1")
         '
         'rbPrevStyle2
         '
@@ -3505,6 +3736,7 @@ Partial Class frmMainGallanex
         Me.rbPrevStyle2.Name = "rbPrevStyle2"
         Me.rbPrevStyle2.Size = New System.Drawing.Size(250, 17)
         Me.rbPrevStyle2.Text = "Style 2: the screens in the handheld frame"
+        resources.ApplyResources(Me.rbPrevStyle2, "rbPrevStyle2")
         '
         'btnExport
         '
@@ -3512,6 +3744,7 @@ Partial Class frmMainGallanex
         Me.btnExport.Name = "btnExport"
         Me.btnExport.Size = New System.Drawing.Size(150, 30)
         Me.btnExport.Text = "Export"
+        resources.ApplyResources(Me.btnExport, "btnExport")
         '
         'btnExDS
         '
@@ -3519,6 +3752,7 @@ Partial Class frmMainGallanex
         Me.btnExDS.Name = "btnExDS"
         Me.btnExDS.Size = New System.Drawing.Size(220, 30)
         Me.btnExDS.Text = "Export the screens as previewed"
+        resources.ApplyResources(Me.btnExDS, "btnExDS")
         '
         'GroupBox6
         '
@@ -3534,6 +3768,7 @@ Partial Class frmMainGallanex
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(676, 110)
         Me.GroupBox6.Text = "Theme and project"
+        resources.ApplyResources(Me.GroupBox6, "GroupBox6")
         '
         'Label42
         '
@@ -3542,6 +3777,7 @@ Partial Class frmMainGallanex
         Me.Label42.Name = "Label42"
         Me.Label42.Size = New System.Drawing.Size(40, 13)
         Me.Label42.Text = "Title:"
+        resources.ApplyResources(Me.Label42, "Label42")
         '
         'txtTitle
         '
@@ -3556,6 +3792,7 @@ Partial Class frmMainGallanex
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(46, 13)
         Me.Label43.Text = "Author:"
+        resources.ApplyResources(Me.Label43, "Label43")
         '
         'txtAuthor
         '
@@ -3569,6 +3806,7 @@ Partial Class frmMainGallanex
         Me.btnNewTheme.Name = "btnNewTheme"
         Me.btnNewTheme.Size = New System.Drawing.Size(140, 30)
         Me.btnNewTheme.Text = "New theme"
+        resources.ApplyResources(Me.btnNewTheme, "btnNewTheme")
         '
         'btnSaveProj
         '
@@ -3576,6 +3814,7 @@ Partial Class frmMainGallanex
         Me.btnSaveProj.Name = "btnSaveProj"
         Me.btnSaveProj.Size = New System.Drawing.Size(140, 30)
         Me.btnSaveProj.Text = "Save project..."
+        resources.ApplyResources(Me.btnSaveProj, "btnSaveProj")
         '
         'btnLoadProj
         '
@@ -3583,6 +3822,7 @@ Partial Class frmMainGallanex
         Me.btnLoadProj.Name = "btnLoadProj"
         Me.btnLoadProj.Size = New System.Drawing.Size(140, 30)
         Me.btnLoadProj.Text = "Load project..."
+        resources.ApplyResources(Me.btnLoadProj, "btnLoadProj")
         '
         'btnImport
         '
@@ -3590,6 +3830,7 @@ Partial Class frmMainGallanex
         Me.btnImport.Name = "btnImport"
         Me.btnImport.Size = New System.Drawing.Size(180, 30)
         Me.btnImport.Text = "Import a theme folder..."
+        resources.ApplyResources(Me.btnImport, "btnImport")
         '
         'GroupBox1
         '
@@ -3599,6 +3840,7 @@ Partial Class frmMainGallanex
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(676, 56)
         Me.GroupBox1.Text = "Linked screens"
+        resources.ApplyResources(Me.GroupBox1, "GroupBox1")
         '
         'Label22
         '
@@ -3607,6 +3849,7 @@ Partial Class frmMainGallanex
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(106, 13)
         Me.Label22.Text = "Link offset (px):"
+        resources.ApplyResources(Me.Label22, "Label22")
         '
         'txtLinkValue
         '
@@ -3628,6 +3871,7 @@ Partial Class frmMainGallanex
         Me.Name = "frmMainGallanex"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "R4 Theme Creator"
+        resources.ApplyResources(Me, "$this")
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox6.ResumeLayout(False)
