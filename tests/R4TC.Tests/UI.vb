@@ -5,15 +5,18 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs test code on one UI thread with a message loop, as the program's own forms run, and
-''' answers the message boxes that handlers open.
+''' answers the modal windows that handlers open.
 ''' </summary>
 Friend Module UI
     Private host As Control
-    Private ReadOnly started As New ManualResetEvent(False)
-    ''' <summary>The message boxes answered so far, as "caption|text".</summary>
-    Friend ReadOnly Boxes As New List(Of String)
-    Private ReadOnly answers As New Queue(Of DialogResult)
     Private WithEvents ticker As System.Windows.Forms.Timer
+    Private ReadOnly started As New ManualResetEvent(False)
+    Private ReadOnly answers As New Queue(Of DialogResult)
+    Private ReadOnly ticks As New Dictionary(Of Form, Integer)
+    ''' <summary>The modal windows answered in this run: "caption|text" for a message box, else the window's type.</summary>
+    Friend ReadOnly Boxes As New List(Of String)
+    ''' <summary>The path that the next file dialog answers with.</summary>
+    Friend FilePath As String
 
     ''' <summary>Starts the UI thread on first use (not in a type constructor, which the thread would wait on).</summary>
     Private Sub Start()
@@ -33,29 +36,45 @@ Friend Module UI
         started.WaitOne()
     End Sub
 
-    ''' <summary>Runs the action on the UI thread; message boxes get the given answers in turn, then OK.</summary>
+    ''' <summary>Runs the action on the UI thread; modal windows get the given answers in turn, then OK.</summary>
     Sub Run(ByVal action As Action, ByVal ParamArray replies() As DialogResult)
         Dim err As Exception = Nothing
+        Dim done As New ManualResetEvent(False)
         Start()
-        host.Invoke(Sub()
-                        Boxes.Clear() : answers.Clear()
-                        For Each r In replies : answers.Enqueue(r) : Next
-                        Try
-                            action()
-                        Catch ex As Exception
-                            err = ex
-                        End Try
-                    End Sub)
+        host.BeginInvoke(Sub()
+                             Boxes.Clear() : answers.Clear()
+                             For Each r In replies : answers.Enqueue(r) : Next
+                             Try
+                                 action()
+                             Catch ex As Exception
+                                 err = ex
+                             End Try
+                             done.Set()
+                         End Sub)
+        If Not done.WaitOne(60000) Then Throw New TimeoutException("the UI thread did not finish in time: " & String.Join(", ", Boxes))
         If err IsNot Nothing Then Throw New Exception(err.ToString, err)
     End Sub
 
+    ''' <summary>
+    ''' Answers every modal window once it has been up for a few ticks: message boxes, the About
+    ''' box, and the colour, folder and file dialogs, whose Color or SelectedPath the test sets
+    ''' beforehand; a file dialog answers with FilePath.
+    ''' </summary>
     Private Sub ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ticker.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
-                Dim text = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                Boxes.Add(f.Text & "|" & text)
-                f.DialogResult = If(answers.Count > 0, answers.Dequeue, DialogResult.OK)
+            If Not (f.Visible AndAlso f.Modal) Then Continue For
+            ticks(f) = If(ticks.ContainsKey(f), ticks(f), 0) + 1
+            If ticks(f) <> 6 Then Continue For
+            Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+            Dim text = f.GetType.GetField("msgbox_text", flags)
+            Boxes.Add(If(text Is Nothing, f.GetType.Name, f.Text & "|" & text.GetValue(f)))
+            Dim owner = f.GetType.GetField("owner", flags)
+            If owner IsNot Nothing AndAlso TypeOf owner.GetValue(f) Is FileDialog Then
+                ' What the dialog's own Open or Save button does with a typed name.
+                GetType(FileDialog).GetField("fileNames", flags).SetValue(owner.GetValue(f), New String() {FilePath})
+                GetType(FileDialog).GetField("disable_form_closed_event", flags).SetValue(owner.GetValue(f), True)
             End If
+            f.DialogResult = If(answers.Count > 0, answers.Dequeue, DialogResult.OK)
         Next
     End Sub
 
@@ -63,6 +82,11 @@ Friend Module UI
     Function Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return target.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
     End Function
+
+    ''' <summary>Calls a handler of the form's with the control as sender and empty event data.</summary>
+    Sub Click(ByVal f As Form, ByVal handler As String, ByVal sender As Object)
+        Invoke(f, handler, sender, EventArgs.Empty)
+    End Sub
 
     ''' <summary>Reads a private field of the object by name.</summary>
     Function Field(ByVal target As Object, ByVal name As String) As Object
@@ -92,5 +116,10 @@ Friend Module UI
             b.Save(p, If(ext = ".bmp", Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Png))
         End Using
         Return p
+    End Function
+
+    ''' <summary>A new empty temporary folder.</summary>
+    Function Folder() As String
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString("N"))).FullName
     End Function
 End Module
