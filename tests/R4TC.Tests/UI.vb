@@ -13,6 +13,8 @@ Friend Module UI
     Private ReadOnly started As New ManualResetEvent(False)
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private ReadOnly ticks As New Dictionary(Of Form, Integer)
+    Private ReadOnly known As New List(Of Form)
+    Private ReadOnly given As New Dictionary(Of Form, DialogResult)
     ''' <summary>The modal windows answered in this run: "caption|text" for a message box, else the window's type.</summary>
     Friend ReadOnly Boxes As New List(Of String)
     ''' <summary>The path that the next file dialog answers with.</summary>
@@ -61,20 +63,30 @@ Friend Module UI
     ''' beforehand; a file dialog answers with FilePath.
     ''' </summary>
     Private Sub ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ticker.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not (f.Visible AndAlso f.Modal) Then Continue For
+        ' A dialog's window is used again for its next showing, without coming back to OpenForms.
+        For Each f As Form In Application.OpenForms
+            If Not known.Contains(f) Then known.Add(f)
+        Next
+        known.RemoveAll(Function(k) k.IsDisposed)
+        For Each f As Form In known.ToList
+            If Not (f.Visible AndAlso f.Modal) Then ticks.Remove(f) : given.Remove(f) : Continue For
             ticks(f) = If(ticks.ContainsKey(f), ticks(f), 0) + 1
-            If ticks(f) <> 6 Then Continue For
+            ' The answer is given again until the window has gone, as one can come before it listens.
+            If ticks(f) Mod 6 <> 0 Then Continue For
             Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-            Dim text = f.GetType.GetField("msgbox_text", flags)
-            Boxes.Add(If(text Is Nothing, f.GetType.Name, f.Text & "|" & text.GetValue(f)))
+            If Not given.ContainsKey(f) Then
+                Dim text = f.GetType.GetField("msgbox_text", flags)
+                Boxes.Add(If(text Is Nothing, f.GetType.Name, f.Text & "|" & text.GetValue(f)))
+                given(f) = If(answers.Count > 0, answers.Dequeue, DialogResult.OK)
+            End If
             Dim owner = f.GetType.GetField("owner", flags)
             If owner IsNot Nothing AndAlso TypeOf owner.GetValue(f) Is FileDialog Then
                 ' What the dialog's own Open or Save button does with a typed name.
                 GetType(FileDialog).GetField("fileNames", flags).SetValue(owner.GetValue(f), New String() {FilePath})
                 GetType(FileDialog).GetField("disable_form_closed_event", flags).SetValue(owner.GetValue(f), True)
             End If
-            f.DialogResult = If(answers.Count > 0, answers.Dequeue, DialogResult.OK)
+            f.DialogResult = DialogResult.None
+            f.DialogResult = given(f)
         Next
     End Sub
 
@@ -88,9 +100,11 @@ Friend Module UI
         Invoke(f, handler, sender, EventArgs.Empty)
     End Sub
 
-    ''' <summary>Reads a private field of the object by name.</summary>
+    ''' <summary>Reads a private field, or a control, of the object by name.</summary>
     Function Field(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType.GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(target)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim fi = target.GetType.GetField(name, flags)
+        Return If(fi IsNot Nothing, fi.GetValue(target), target.GetType.GetProperty(name, flags).GetValue(target))
     End Function
 
     ''' <summary>A new main window, shown, so that its Load has run.</summary>
@@ -113,7 +127,8 @@ Friend Module UI
         Dim p = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString("N") & ext)
         Using b As New Bitmap(w, h), g = Graphics.FromImage(b)
             g.Clear(c)
-            b.Save(p, If(ext = ".bmp", Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Png))
+            b.Save(p, New Dictionary(Of String, Imaging.ImageFormat) From {{".png", Imaging.ImageFormat.Png}, {".bmp", Imaging.ImageFormat.Bmp},
+                      {".jpg", Imaging.ImageFormat.Jpeg}, {".gif", Imaging.ImageFormat.Gif}}(ext))
         End Using
         Return p
     End Function
