@@ -14,7 +14,9 @@ Public Class FileJobTests
                    Dim f = UI.NewMain()
                    Dim dir = UI.Folder()
                    UI.Invoke(f, "loadImgToPB", "gba", UI.Picture(64, 48, Color.Red))
-                   f.txtExportPath.Text = dir
+                   f.FolderDialog.SelectedPath = dir
+                   UI.Click(f, "Button3_Click", f.Button3)
+                   Assert.Equal(dir, f.txtExportPath.Text)
                    f.cbExportBit.SelectedIndex = 2
                    f.rbPrevStyle2.Checked = True
                    UI.Click(f, "btnExport_Click", f.btnExport)
@@ -48,7 +50,7 @@ Public Class FileJobTests
                    UI.Click(f, "btnExport_Click", f.btnExport)
                    Assert.Equal("Export|Please select an export location first!", UI.Boxes.Last)
                    UI.Close(f)
-               End Sub, DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No)
+               End Sub, DialogResult.OK, DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No)
     End Sub
 
     <Fact>
@@ -90,13 +92,15 @@ Public Class FileJobTests
                    UI.Invoke(f, "loadR4Setting", "Color12", "123456")
                    f.txtAuthor.Text = "Ann"
                    f.cbCrop_Ico02.Checked = False
-                   UI.Invoke(f, "saveProj", proj)
+                   UI.FilePath = proj
+                   UI.Click(f, "btnSaveProj_Click", f.btnSaveProj)
                    Assert.Equal("R4TC|Project saved:" & vbCrLf & proj, UI.Boxes.Last)
                    UI.Close(f)
                End Sub)
         UI.Run(Sub()
                    Dim f = UI.NewMain()
-                   UI.Invoke(f, "loadProj", proj)
+                   UI.FilePath = proj
+                   UI.Click(f, "btnLoadProj_Click", f.btnLoadProj)
                    Assert.Equal("R4TC|Project loaded:" & vbCrLf & proj, UI.Boxes.Last)
                    Assert.Equal(pic, f.txtImgPath_File.Text)
                    Assert.Equal("X:0" & vbNewLine & "Y:64", f.lblShift_File.Text)

@@ -33,7 +33,8 @@ Public Class ScreenJobTests
                    Next
                    Assert.True(f.cbExptGBA.Checked)
 
-                   UI.Invoke(f, "loadImgToPB", "logo", "/no/such/picture.png")
+                   UI.FilePath = "/no/such/picture.png"
+                   UI.Click(f, "btnLoadImg_Logo_Click", f.btnLoadImg_Logo)
                    Assert.Contains(UI.Boxes, Function(b) b.StartsWith("R4TC|File does not exists:"))
                    Assert.Null(DirectCast(UI.Field(f, "dsLogo"), ZimG2).Image)
                    UI.Close(f)
@@ -189,8 +190,8 @@ Public Class ScreenJobTests
                    ' Label 5 ("[0] GAME") is white on the File screen until its swatch is changed.
                    Dim redText = Function() Enumerable.Range(0, 60).Sum(Function(x) Enumerable.Range(0, 10).Count(Function(y) IsRed(Pixel(f.pbFile, x, y))))
                    Assert.Equal(0, redText())
-                   UI.Invoke(f, "loadR4Setting", "Color05", "ff0000")
-                   UI.Invoke(f, "redrawPB", "file")
+                   f.ColorDialog.Color = Color.Red
+                   UI.Click(f, "lbl05_Click", f.lbl05)
                    Assert.True(redText() > 5)
                    Assert.Equal(Color.Red.ToArgb, f.lbl05.BackColor.ToArgb)
                    UI.Close(f)
