@@ -69,15 +69,15 @@ Public Class FileJobTests
         File.Delete(Path.Combine(dir, "icons.bmp"))
         UI.Run(Sub()
                    Dim f = UI.NewMain()
-                   UI.Invoke(f, "importINI", dir)
-                   UI.Invoke(f, "importBMP", dir)
+                   f.FolderDialog.SelectedPath = dir
+                   UI.Click(f, "btnImport_Click_1", f.btnImport)
                    Assert.Equal(Color.Red.ToArgb, f.lbl05.BackColor.ToArgb)
                    Assert.Equal(Color.Red.ToArgb, DirectCast(UI.Field(f, "dsFile"), clsBK1).Label05Color.ToArgb)
                    Assert.Equal("Sunset", f.txtTitle.Text)
                    Assert.NotNull(DirectCast(UI.Field(f, "dsLogo"), ZimG2).Image)
-                   Assert.Equal({"Error|Cannot find 'icons.bmp' for Icon screen."}, UI.Boxes)
+                   Assert.Equal({"Confirm|Reset all settings?", "DialogForm", "Error|Cannot find 'icons.bmp' for Icon screen.", "Import|Import complete."}, UI.Boxes)
                    UI.Close(f)
-               End Sub)
+               End Sub, DialogResult.Yes)
     End Sub
 
     <Fact>
