@@ -61,14 +61,15 @@ Partial Public Class frmMainGallanex
                 FolderDialog.Description = "Please select a folder having R4DS theme"
             End If
 
-            ' ch is reused for the folder dialog. Only OK continues, so cancelling imports nothing
-            ' after the reset was confirmed.
+            ' ch is reused for the folder dialog. Only OK resets and imports, so cancelling changes
+            ' nothing after the reset was confirmed.
             ch = FolderDialog.ShowDialog()
 
             If ch = System.Windows.Forms.DialogResult.OK Then
                 Dim folderName As String
                 folderName = FolderDialog.SelectedPath
 
+                clearAll()
                 Call importINI(folderName)
                 Call importBMP(folderName)
                 If My.Settings.SettingLanguage = "zh-HK" Then

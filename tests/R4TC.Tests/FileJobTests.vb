@@ -60,7 +60,8 @@ Public Class FileJobTests
                    Dim f = UI.NewMain()
                    UI.Invoke(f, "loadR4Setting", "Color05", "ff0000")
                    f.txtTitle.Text = "Sunset"
-                   UI.Invoke(f, "loadImgToPB", "logo", UI.Picture(256, 192, Color.Red))
+                   ' Fitted to the screen, the 128x64 picture leaves white bands above and below.
+                   UI.Invoke(f, "loadImgToPB", "logo", UI.Picture(128, 64, Color.Red))
                    UI.Invoke(f, "redrawPB", "logo")
                    f.txtExportPath.Text = dir
                    UI.Click(f, "btnExDS_Click", f.btnExDS)
@@ -69,8 +70,20 @@ Public Class FileJobTests
         File.Delete(Path.Combine(dir, "icons.bmp"))
         UI.Run(Sub()
                    Dim f = UI.NewMain()
+                   ' Left changed before the import, which resets it all.
+                   UI.Invoke(f, "loadImgToPB", "logo", UI.Picture(300, 200, Color.Blue, ".jpg"))
+                   f.tBarLogo.Value = 1470
                    f.FolderDialog.SelectedPath = dir
                    UI.Click(f, "btnImport_Click_1", f.btnImport)
+                   Assert.Equal("", f.txtImgPath_Logo.Text)
+                   Assert.Equal("100%", f.lblScale_Logo.Text)
+                   Assert.Equal("X:0" & vbNewLine & "Y:0", f.lblShift_Logo.Text)
+                   Using logo As New Bitmap(Path.Combine(dir, "logo.bmp"))
+                       Dim isRed = Function(c As Color) c.R > 200 And c.G < 60
+                       For y = 0 To 191
+                           Assert.Equal(isRed(logo.GetPixel(128, y)), isRed(DirectCast(f.pbLogoV.Image, Bitmap).GetPixel(128, y)))
+                       Next
+                   End Using
                    Assert.Equal(Color.Red.ToArgb, f.lbl05.BackColor.ToArgb)
                    Assert.Equal(Color.Red.ToArgb, DirectCast(UI.Field(f, "dsFile"), clsBK1).Label05Color.ToArgb)
                    Assert.Equal("Sunset", f.txtTitle.Text)
