@@ -79,9 +79,8 @@ Public Class FileJobTests
                    Assert.Equal("100%", f.lblScale_Logo.Text)
                    Assert.Equal("X:0" & vbNewLine & "Y:0", f.lblShift_Logo.Text)
                    Using logo As New Bitmap(Path.Combine(dir, "logo.bmp"))
-                       Dim isRed = Function(c As Color) c.R > 200 And c.G < 60
                        For y = 0 To 191
-                           Assert.Equal(isRed(logo.GetPixel(128, y)), isRed(DirectCast(f.pbLogoV.Image, Bitmap).GetPixel(128, y)))
+                           Assert.Equal(ScreenJobTests.IsRed(logo.GetPixel(128, y)), ScreenJobTests.IsRed(DirectCast(f.pbLogoV.Image, Bitmap).GetPixel(128, y)))
                        Next
                    End Using
                    Assert.Equal(Color.Red.ToArgb, f.lbl05.BackColor.ToArgb)

@@ -7,7 +7,7 @@ Public Class ScreenJobTests
         Return DirectCast(pb.Image, Bitmap).GetPixel(x, y)
     End Function
 
-    Private Shared Function IsRed(ByVal c As Color) As Boolean
+    Friend Shared Function IsRed(ByVal c As Color) As Boolean
         Return c.R > 200 And c.G < 60 And c.B < 60
     End Function
 
