@@ -72,16 +72,18 @@ Public MustInherit Class ZDS2
         Dim iPosX As Integer = Me.iLblX(iPos)
         Dim iPosY As Integer = Me.iLblY(iPos)
         Dim sbrTmp As New System.Drawing.SolidBrush(cColor)
+        ' The font is sized in pixels, so fontSize is in bitmap pixels.
+        Dim fntTmp As New System.Drawing.Font("Arial", fontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
         Try
             Me.initMyGraphic(bmDSScreen)
-            ' The font is sized in pixels, so fontSize is in bitmap pixels.
-            Me.gpMyGraphic.DrawString(Me.sLbl(iPos), New System.Drawing.Font("Arial", fontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte)), sbrTmp, iPosX, iPosY)
+            Me.gpMyGraphic.DrawString(Me.sLbl(iPos), fntTmp, sbrTmp, iPosX, iPosY)
             Me.gpMyGraphic.Dispose()
             sbrTmp.Dispose()
         Catch ex As Exception
             Me.errorBox(ex.Message, "ZimG2")
         Finally
             sbrTmp.Dispose()
+            fntTmp.Dispose()
         End Try
     End Sub
 
@@ -121,7 +123,7 @@ Public MustInherit Class ZDS2
                 Case 14
                     Me.gpMyGraphic.DrawImage(My.Resources.Resources.gbaframe, 8, 16, 240, 160)
                 Case Else
-                    Me.gpMyGraphic.FillRectangle(New System.Drawing.SolidBrush(cColor), iPosX, iPosY, iWidth, iHeight)
+                    Me.gpMyGraphic.FillRectangle(sbrTmp, iPosX, iPosY, iWidth, iHeight)
             End Select
 
             Me.gpMyGraphic.Dispose()

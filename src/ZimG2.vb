@@ -442,7 +442,7 @@ Public Class ZimG2
                     iHeight = CInt(iHeight * (iScale) / 100)
             End Select
 
-            positionImg(iWidth, iHeight, amAlignment)
+            positionImg(iWidth, iHeight, aAlignment)
             ' The scale is derived from the width ratio. Example: 512 wide fitted to 256 gives 50.
             If Not smSizeMode = SizeMode.Scale Then iScale = (CDbl(iWidth) / iStartWidth) * 100
 
@@ -463,14 +463,16 @@ Public Class ZimG2
             amAlignment = Alignment.Custom
             smSizeMode = SizeMode.Scale
             iRWidth = iWidth
-            iRHeight = iHeight + 184
+            iRHeight = iHeight
 
             iXStartPos += iXShift
             iYStartPos += iYShift
 
             If bDrawBG Then
                 ' The fill reaches 5 pixels past every edge. The clip limits it to the bitmap.
-                gpMyGraphic.FillRectangle(New SolidBrush(cBGCara), -5, -5, iMWidth + (2 * 5), iMHeight + (2 * 5))
+                Using sbBG As New SolidBrush(cBGCara)
+                    gpMyGraphic.FillRectangle(sbBG, -5, -5, iMWidth + (2 * 5), iMHeight + (2 * 5))
+                End Using
             End If
             If Not imMyImage Is Nothing Then gpMyGraphic.DrawImage(imMyImage, iXStartPos, iYStartPos, iWidth, iHeight)
 
@@ -483,7 +485,9 @@ Public Class ZimG2
                 ' The mask starts one pixel above and left of the image and is one pixel larger.
                 ' Its right and bottom edges therefore match the image's. Example: an image at x
                 ' 10, 100 wide, gives a mask from 9 to 110.
-                gpMyGraphic.FillRectangle(New SolidBrush(Color.FromArgb(MaskTrans, MaskColor.R, MaskColor.G, MaskColor.B)), iXStartPos - 1, iYStartPos - 1, iWidth + 1, iHeight + 1)
+                Using sbMask As New SolidBrush(Color.FromArgb(MaskTrans, MaskColor.R, MaskColor.G, MaskColor.B))
+                    gpMyGraphic.FillRectangle(sbMask, iXStartPos - 1, iYStartPos - 1, iWidth + 1, iHeight + 1)
+                End Using
             End If
 
             gpMyGraphic.Dispose()

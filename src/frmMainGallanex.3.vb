@@ -69,8 +69,8 @@ Partial Public Class frmMainGallanex
         ' A blank or whitespace-only path saves nothing and shows no message.
         If sFile.Trim = "" Then Exit Sub
 
+        Dim objWriter As IO.StreamWriter = Nothing
         Try
-            Dim objWriter As IO.StreamWriter
             objWriter = My.Computer.FileSystem.OpenTextFileWriter(sFile, False)
 
             objWriter.WriteLine(";=====================================================")
@@ -86,6 +86,7 @@ Partial Public Class frmMainGallanex
             Dim lblMask As Label
             Dim cbLink As CheckBox
             Dim lblBG As Label
+            Dim cbLinkGBA As New CheckBox 'dummy for GBA handle
 
             ' sHeader(0) is "system", written separately below. i=0 has no Case and would leave
             ' the controls unset, and i=9 is past the end of sHeader.
@@ -133,7 +134,7 @@ Partial Public Class frmMainGallanex
                         cbMask = cbMask_GBA
                         sbMask = sbMaskTrans_GBA
                         lblMask = lblMask_GBA
-                        cbLink = cbMask_GBA
+                        cbLink = cbLinkGBA
                         cbLink.Checked = False
                         lblBG = lblBG_GBA
                         ds = New clsGBA
@@ -143,7 +144,7 @@ Partial Public Class frmMainGallanex
                         cbMask = cbCrop_Ico01
                         sbMask = sbMaskTrans_GBA 'no use id only
                         lblMask = lblMask_GBA 'no use id only
-                        cbLink = cbMask_GBA 'no use id only
+                        cbLink = cbLinkGBA 'no use id only
                         cbLink.Checked = False
                         lblBG = lblBG_Ico01
                         ds = New ZimG2
@@ -153,7 +154,7 @@ Partial Public Class frmMainGallanex
                         cbMask = cbCrop_Ico02
                         sbMask = sbMaskTrans_GBA 'no use id only
                         lblMask = lblMask_GBA 'no use id only
-                        cbLink = cbMask_GBA 'no use id only
+                        cbLink = cbLinkGBA 'no use id only
                         cbLink.Checked = False
                         lblBG = lblBG_Ico02
                         ds = New ZimG2
@@ -163,7 +164,7 @@ Partial Public Class frmMainGallanex
                         cbMask = cbCrop_Ico03
                         sbMask = sbMaskTrans_GBA 'no use id only
                         lblMask = lblMask_GBA 'no use id only
-                        cbLink = cbMask_GBA 'no use id only
+                        cbLink = cbLinkGBA 'no use id only
                         cbLink.Checked = False
                         lblBG = lblBG_Ico03
                         ds = New ZimG2
@@ -225,6 +226,7 @@ Partial Public Class frmMainGallanex
             errorBox(ex.Message, "Error")
             bHasError = True
         Finally
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
         If bHasError = False Then
             MessageBox.Show("Project saved:" & vbCrLf & sFile, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -266,7 +268,7 @@ Partial Public Class frmMainGallanex
             Exit Sub
         End If
 
-        Dim objReader As IO.StreamReader
+        Dim objReader As IO.StreamReader = Nothing
 
         Try
 
@@ -278,9 +280,9 @@ Partial Public Class frmMainGallanex
                 sLoad = objReader.ReadLine()
 
                 If sLoad.StartsWith(";") = False Then
-                    ' Only the text between the first and second "=" is kept, so a path or title
-                    ' containing "=" is cut short on load.
-                    s = sLoad.Split("="c)
+                    ' Everything after the first "=" is the value, so a path or title may itself
+                    ' contain "=".
+                    s = sLoad.Split(New Char() {"="c}, 2)
                     sTemp = s(0).Split("."c)(0)
                     ' A line with no "." in its key, including a blank line, throws here. That
                     ' ends the whole load, and the settings read before it stay applied.
@@ -474,7 +476,7 @@ Partial Public Class frmMainGallanex
             errorBox(ex.Message, "Error")
             bHasError = True
         Finally
-
+            If objReader IsNot Nothing Then objReader.Close()
         End Try
         If bHasError = False Then
             MessageBox.Show("Project loaded:" & vbCrLf & sFile, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -302,15 +302,15 @@ Partial Public Class frmMainGallanex
     ' import bmp from drive
     Private Sub importBMP(ByVal sPath As String)
 
-        ' A missing screen file is reported and the others still load. gbaframe.bmp is optional
-        ' and its absence is silent. An exception from one load skips the ones after it.
+        ' A missing screen file, or one loadImgZ cannot read, is reported and the others still
+        ' load. gbaframe.bmp is optional and its absence is silent.
         Try
             ' check the file
             ' load 'logo.bmp'
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CombinePath(sPath, "logo.bmp")) Then
-                ' Image.FromFile keeps the file open while the image is in use, so these bitmaps
-                ' stay locked until the images are released.
-                dsLogo.Image = Image.FromFile(My.Computer.FileSystem.CombinePath(sPath, "logo.bmp"))
+                ' loadImgZ reads the file into memory, so the bitmaps are not kept locked and can be
+                ' exported over.
+                dsLogo.loadImgZ(My.Computer.FileSystem.CombinePath(sPath, "logo.bmp"))
             Else
                 If My.Settings.SettingLanguage = "zh-HK" Then
                     errorBox("找不到 'logo.bmp'。", "Error")
@@ -321,7 +321,7 @@ Partial Public Class frmMainGallanex
 
             ' 'icons.bmp'
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CombinePath(sPath, "icons.bmp")) Then
-                dsIcon.Image = Image.FromFile(My.Computer.FileSystem.CombinePath(sPath, "icons.bmp"))
+                dsIcon.loadImgZ(My.Computer.FileSystem.CombinePath(sPath, "icons.bmp"))
             Else
                 If My.Settings.SettingLanguage = "zh-HK" Then
                     errorBox("找不到 'icons.bmp'。", "Error")
@@ -332,7 +332,7 @@ Partial Public Class frmMainGallanex
 
             ' 'bckgrd_1.bmp'
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CombinePath(sPath, "bckgrd_1.bmp")) Then
-                dsFile.Image = Image.FromFile(My.Computer.FileSystem.CombinePath(sPath, "bckgrd_1.bmp"))
+                dsFile.loadImgZ(My.Computer.FileSystem.CombinePath(sPath, "bckgrd_1.bmp"))
             Else
                 If My.Settings.SettingLanguage = "zh-HK" Then
                     errorBox("找不到 'bckgrd_1.bmp'。", "Error")
@@ -343,7 +343,7 @@ Partial Public Class frmMainGallanex
 
             ' 'bckgrd_2.bmp'
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CombinePath(sPath, "bckgrd_2.bmp")) Then
-                dsInfo.Image = Image.FromFile(My.Computer.FileSystem.CombinePath(sPath, "bckgrd_2.bmp"))
+                dsInfo.loadImgZ(My.Computer.FileSystem.CombinePath(sPath, "bckgrd_2.bmp"))
             Else
                 If My.Settings.SettingLanguage = "zh-HK" Then
                     errorBox("找不到 'bckgrd_2.bmp'。", "Error")
@@ -353,7 +353,7 @@ Partial Public Class frmMainGallanex
             End If
 
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CombinePath(sPath, "gbaframe.bmp")) Then
-                dsGBA.Image = Image.FromFile(My.Computer.FileSystem.CombinePath(sPath, "gbaframe.bmp"))
+                dsGBA.loadImgZ(My.Computer.FileSystem.CombinePath(sPath, "gbaframe.bmp"))
             End If
 
         Catch er As Exception
@@ -448,11 +448,10 @@ Partial Public Class frmMainGallanex
                     ' Lines starting with ';' or '[' are skipped, so section headers are ignored.
                     ' Keys from [About] and [Color] reach loadR4Setting the same way.
                     If (sStr.StartsWith(";") Or sStr.StartsWith("[")) = False Then
-                        ' Only the text before the first '=' and the text between the first and
-                        ' second '=' are passed on, so a value containing another '=' is cut
-                        ' short. Blank lines and lines without '=' give one part and fail the
-                        ' length check. Key and value are passed untrimmed.
-                        sTemp = sStr.Split("="c)
+                        ' The text before the first '=' is the key and all after it the value, so
+                        ' a value may itself contain '='. Blank lines and lines without '=' give
+                        ' one part and fail the length check. Key and value are passed untrimmed.
+                        sTemp = sStr.Split(New Char() {"="c}, 2)
                         ' load it
                         If sTemp.Length > 1 Then loadR4Setting(sTemp(0), sTemp(1))
                     End If
@@ -542,7 +541,7 @@ Partial Public Class frmMainGallanex
                 pGraphics.CompositingQuality = CompositingQuality.HighQuality
                 pGraphics.SmoothingMode = SmoothingMode.AntiAlias
                 ' draw background
-                pGraphics.FillRectangle(New SolidBrush(Color.FromArgb(255, 45, 45, 45)), 0, 0, 513, 405)
+                pGraphics.FillRectangle(New SolidBrush(Color.FromArgb(255, 45, 45, 45)), 0, 0, 515, 405)
                 ' draw logo
                 pGraphics.DrawImage(dsLogo.getDSScreen, 1, 1)
                 ' draw icons

@@ -76,11 +76,12 @@ Partial Public Class frmMainGallanex
             nIcoWidth = CInt(IIf(dsIco.iRWidth < 73, 73, dsIco.iRWidth))
             nIcoHeight = CInt(IIf(dsIco.iRHeight < 72, 72, dsIco.iRHeight))
 
-            ' Maximum is assigned before Value so the new position is inside the range.
+            ' Maximum is assigned before Value, and Value is pinned to 0..Maximum as in redrawPB,
+            ' because a shift kept from a larger icon can fall outside the new range.
             sbANows.Maximum = nIcoWidth + 82
-            sbANows.Value = nIcoWidth + nXShift
+            sbANows.Value = Math.Min(Math.Max(nIcoWidth + nXShift, 0), sbANows.Maximum)
             sbAEw.Maximum = nIcoHeight + 81
-            sbAEw.Value = nIcoHeight + nYShift
+            sbAEw.Value = Math.Min(Math.Max(nIcoHeight + nYShift, 0), sbAEw.Maximum)
 
             lblShift.Text = "X:" & nXShift & vbNewLine & "Y:" & nYShift
         End If
@@ -450,7 +451,7 @@ Partial Public Class frmMainGallanex
         End If
     End Sub
     Private Sub cbSizeMInfo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSizeMInfo.SelectedIndexChanged
-        If Not dsFile Is Nothing Then
+        If Not dsInfo Is Nothing Then
             If cbSizeMInfo.SelectedIndex < 0 Then cbSizeMInfo.SelectedIndex = 0
             dsInfo.ImageSizeMode = cbSizeMInfo.SelectedIndex
             redrawPB("info")

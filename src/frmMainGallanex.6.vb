@@ -80,9 +80,9 @@ Partial Public Class frmMainGallanex
             e.Cancel = True
         End If
 
-        ' CInt throws on empty or non-numeric text, which would end this handler before the export
-        ' options below are stored. A decimal such as 2.5 is rounded to even, giving 2.
-        My.Settings.LinkValue = CInt(txtLinkValue.Text)
+        ' Empty or non-numeric text leaves the stored value as it was, so the export options below
+        ' are still stored. A decimal such as 2.5 is rounded to even, giving 2.
+        If IsNumeric(txtLinkValue.Text) Then My.Settings.LinkValue = CInt(txtLinkValue.Text)
 
         My.Settings.ExportBMP = cbExptBMP.Checked
         My.Settings.ExportGBA = cbExptGBA.Checked

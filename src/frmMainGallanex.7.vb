@@ -772,7 +772,7 @@ Partial Public Class frmMainGallanex
             ' settings.
             txtImgPath_Icon.Text = txtImgPath_Logo.Text
         ElseIf cbLink_Logo.Checked = False And cbLink_Icon.Checked = True Then
-            cbLink_Icon.Checked = False : Me.GroupBox10.Enabled = True
+            cbLink_Icon.Checked = False : cbLink_Icon.Enabled = True : Me.GroupBox10.Enabled = True
             cbSizeMIcon.Enabled = True : lblBG_Icon.Enabled = True
             sbXShift_Icon.Enabled = True : sbYShift_Icon.Enabled = True
             tBarIcon.Enabled = True : gpImg_Icon.Enabled = True

@@ -24,9 +24,10 @@ Partial Public Class frmMainGallanex
             ' The Info path box mirrors File's path at the moment of linking only.
             txtImgPath_Info.Text = txtImgPath_File.Text
         ElseIf Not cbLink_File.Checked And cbLink_Info.Checked Then
-            ' Unlinking File also unlinks Info and re-enables Info's editing controls. Info keeps
-            ' the settings copied from File.
+            ' Unlinking File also unlinks Info and re-enables Info's editing controls and its
+            ' link box. Info keeps the settings copied from File.
             cbLink_Info.Checked = False
+            cbLink_Info.Enabled = True
             GroupBox13.Enabled = True
             cbSizeMInfo.Enabled = True
             lblBG_Info.Enabled = True

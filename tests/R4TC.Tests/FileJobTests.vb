@@ -104,9 +104,11 @@ Public Class FileJobTests
                    UI.Invoke(f, "loadR4Setting", "Color12", "123456")
                    f.txtAuthor.Text = "Ann"
                    f.cbCrop_Ico02.Checked = False
+                   f.cbMask_GBA.Checked = True
                    UI.FilePath = proj
                    UI.Click(f, "btnSaveProj_Click", f.btnSaveProj)
                    Assert.Equal("R4TC|Project saved:" & vbCrLf & proj, UI.Boxes.Last)
+                   Assert.True(f.cbMask_GBA.Checked)
                    UI.Close(f)
                End Sub)
         UI.Run(Sub()
@@ -119,6 +121,7 @@ Public Class FileJobTests
                    Assert.Equal("Ann", f.txtAuthor.Text)
                    Assert.Equal(Color.FromArgb(&H12, &H34, &H56).ToArgb, f.lbl12.BackColor.ToArgb)
                    Assert.False(f.cbCrop_Ico02.Checked Or DirectCast(UI.Field(f, "dsIcon"), clsIcon).CropMediaIcon)
+                   Assert.True(DirectCast(UI.Field(f, "dsGBA"), ZimG2).IsDrawMask)
 
                    UI.Boxes.Clear()
                    UI.Invoke(f, "loadProj", Path.ChangeExtension(proj, ".r4tc"))
@@ -177,6 +180,7 @@ Public Class FileJobTests
                    f.cbExportBit.SelectedIndex = 2
                    f.rbPrevStyle2.Checked = True
                    f.cbExptINI.Checked = False
+                   f.txtLinkValue.Text = ""
                    f.Close()
                    Assert.False(f.IsDisposed)
                    Assert.Equal("Confirm|Are you sure you want to exit the programme?", UI.Boxes(0))

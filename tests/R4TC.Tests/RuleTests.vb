@@ -23,7 +23,7 @@ Public Class RuleTests
     <InlineData(ZimG2.SizeMode.Zoom, 100, 50, 100, 50, 0, 0)>
     Sub SizeModesGiveTheDrawnSizeAndPlace(ByVal mode As ZimG2.SizeMode, ByVal w As Integer, ByVal h As Integer, ByVal rw As Integer, ByVal rh As Integer, ByVal x As Integer, ByVal y As Integer)
         Dim z = Drawn(w, h, mode)
-        Assert.Equal({rw, rh, x, y}, {z.iRWidth, z.iRHeight - 184, z.iXShift, z.iYShift})
+        Assert.Equal({rw, rh, x, y}, {z.iRWidth, z.iRHeight, z.iXShift, z.iYShift})
         Assert.Equal(ZimG2.SizeMode.Scale, z.ImageSizeMode)
         Assert.Equal(ZimG2.Alignment.Custom, z.ImageAlignment)
     End Sub

@@ -123,7 +123,7 @@ Public Class ScreenJobTests
 
                    ' The bars hold (width floored at 256) + shift and (iRHeight floored at 192) + shift.
                    UI.Invoke(f, "sbXShift_File_Scroll", f.sbXShift_File, EndScroll(266))
-                   UI.Invoke(f, "sbYShift_File_Scroll", f.sbYShift_File, EndScroll(ds.iRHeight + 7))
+                   UI.Invoke(f, "sbYShift_File_Scroll", f.sbYShift_File, EndScroll(192 + 7))
                    Assert.Equal("X:10" & vbNewLine & "Y:7", f.lblShift_File.Text)
                    Assert.True(IsRed(Pixel(f.pbFileV, 11, 8)) And Not IsRed(Pixel(f.pbFileV, 9, 8)))
                    UI.Close(f)
@@ -144,6 +144,9 @@ Public Class ScreenJobTests
 
                    f.cbSizeMIco01.SelectedIndex = ZimG2.SizeMode.Stretch
                    Assert.True(IsRed(Pixel(f.pbIcon, 46, 64)))
+                   ' Shifted fully left at 500%, then scaled back down: the bar stays in range.
+                   UI.Invoke(f, "sbScale_Ico01_Scroll", f.sbScale_Ico01, EndScroll(500))
+                   UI.Invoke(f, "sbXShift_Ico01_Scroll", f.sbXShift_Ico01, EndScroll(0))
                    UI.Invoke(f, "sbScale_Ico01_Scroll", f.sbScale_Ico01, EndScroll(100))
                    Assert.Equal("100%", f.lblScale_Ico01.Text)
                    Assert.Equal(40, ds.iconGame.iRWidth)
@@ -155,7 +158,7 @@ Public Class ScreenJobTests
                    f.cbCrop_Ico01.Checked = False
                    Assert.False(f.btnTopLeft_Ico01.Enabled Or f.cbSizeMIco01.Enabled)
                    Assert.Equal(5, ds.iconGameXShift)
-                   UI.Invoke(f, "sbYShift_Ico01_Scroll", f.sbYShift_Ico01, EndScroll(ds.iconGame.iRHeight - 3))
+                   UI.Invoke(f, "sbYShift_Ico01_Scroll", f.sbYShift_Ico01, EndScroll(72 - 3))
                    Assert.Equal(-3, ds.iconGameYShift)
                    Assert.True(IsRed(Pixel(f.pbIcon, 10 + 5 + 20, 62 - 3 + 10)))
 
@@ -219,7 +222,7 @@ Public Class ScreenJobTests
                    UI.Invoke(f, "sbScale_Logo_Scroll", f.sbScale_Logo, EndScroll(80))
                    Assert.Equal(80.0, icon.Scale)
                    f.cbLink_Logo.Checked = False
-                   Assert.True(f.GroupBox10.Enabled And Not f.cbLink_Icon.Checked)
+                   Assert.True(f.GroupBox10.Enabled And f.cbLink_Icon.Enabled And Not f.cbLink_Icon.Checked)
 
                    Dim file As ZimG2 = UI.Field(f, "dsFile"), info As ZimG2 = UI.Field(f, "dsInfo")
                    UI.Invoke(f, "loadImgToPB", "file", UI.Picture(64, 48, Color.Red))
@@ -228,6 +231,8 @@ Public Class ScreenJobTests
                    Assert.Same(file.Image, info.Image)
                    Assert.Equal(file.iYShift - 284 + 4, info.iYShift)
                    Assert.False(f.GroupBox13.Enabled)
+                   f.cbLink_File.Checked = False
+                   Assert.True(f.cbLink_Info.Enabled)
                    UI.Close(f)
                End Sub)
     End Sub
