@@ -1,4 +1,0 @@
-Partial Public Class frmMainGallanex
-    Inherits System.Windows.Forms.Form
-
-End Class
