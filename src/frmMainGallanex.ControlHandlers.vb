@@ -438,17 +438,17 @@ Partial Public Class frmMainGallanex
         ' CheckedChanged fires both for the button losing the check and the one gaining it, so
         ' only the checked one acts.
         If rbSideA.Checked = True Then
-            toogleDSScreen(True)
+            toggleDSScreen(True)
         End If
     End Sub
     Private Sub rbSideB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbSideB.CheckedChanged
         If rbSideB.Checked = True Then
-            toogleDSScreen(False)
+            toggleDSScreen(False)
         End If
     End Sub
     Private Sub rbGBA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbGBA.CheckedChanged
         If rbGBA.Checked = True Then
-            toogleGBAScreen(True)
+            toggleGBAScreen(True)
         End If
     End Sub
 
@@ -538,9 +538,9 @@ Partial Public Class frmMainGallanex
             ' Tabs 0 and 1 belong to side A, 2 and 3 to side B, and 4 to the GBA screen.
             ' Reordering the tabs breaks this mapping. Checking the radio button raises its
             ' CheckedChanged, which toggles the screen again if it was not already selected.
-            Case 0, 1 : toogleDSScreen(True) : rbSideA.Checked = True
-            Case 2, 3 : toogleDSScreen(False) : rbSideB.Checked = True
-            Case 4 : toogleGBAScreen(True) : rbGBA.Checked = True
+            Case 0, 1 : toggleDSScreen(True) : rbSideA.Checked = True
+            Case 2, 3 : toggleDSScreen(False) : rbSideB.Checked = True
+            Case 4 : toggleGBAScreen(True) : rbGBA.Checked = True
         End Select
     End Sub
     Private Sub pbGBA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbGBA.Click

@@ -162,7 +162,7 @@ Partial Class frmMainGallanex
         Me.btnTopRight_File = New System.Windows.Forms.Button
         Me.btnMidLeft_File = New System.Windows.Forms.Button
         Me.btnMidCenter_File = New System.Windows.Forms.Button
-        Me.btnMidRight_Right = New System.Windows.Forms.Button
+        Me.btnMidRight_File = New System.Windows.Forms.Button
         Me.btnBottomLeft_File = New System.Windows.Forms.Button
         Me.btnBottomCenter_File = New System.Windows.Forms.Button
         Me.btnBottomRight_File = New System.Windows.Forms.Button
@@ -1830,7 +1830,7 @@ Partial Class frmMainGallanex
         Me.GroupBox12.Controls.Add(Me.btnTopRight_File)
         Me.GroupBox12.Controls.Add(Me.btnMidLeft_File)
         Me.GroupBox12.Controls.Add(Me.btnMidCenter_File)
-        Me.GroupBox12.Controls.Add(Me.btnMidRight_Right)
+        Me.GroupBox12.Controls.Add(Me.btnMidRight_File)
         Me.GroupBox12.Controls.Add(Me.btnBottomLeft_File)
         Me.GroupBox12.Controls.Add(Me.btnBottomCenter_File)
         Me.GroupBox12.Controls.Add(Me.btnBottomRight_File)
@@ -1880,13 +1880,13 @@ Partial Class frmMainGallanex
         Me.btnMidCenter_File.Text = "C"
         resources.ApplyResources(Me.btnMidCenter_File, "btnMidCenter_File")
         '
-        'btnMidRight_Right
+        'btnMidRight_File
         '
-        Me.btnMidRight_Right.Location = New System.Drawing.Point(80, 50)
-        Me.btnMidRight_Right.Name = "btnMidRight_Right"
-        Me.btnMidRight_Right.Size = New System.Drawing.Size(32, 26)
-        Me.btnMidRight_Right.Text = "R"
-        resources.ApplyResources(Me.btnMidRight_Right, "btnMidRight_Right")
+        Me.btnMidRight_File.Location = New System.Drawing.Point(80, 50)
+        Me.btnMidRight_File.Name = "btnMidRight_File"
+        Me.btnMidRight_File.Size = New System.Drawing.Size(32, 26)
+        Me.btnMidRight_File.Text = "R"
+        resources.ApplyResources(Me.btnMidRight_File, "btnMidRight_File")
         '
         'btnBottomLeft_File
         '

@@ -5,7 +5,7 @@ Partial Class frmMainGallanex
     Friend WithEvents btnTopRight_File As System.Windows.Forms.Button
     Friend WithEvents btnBottomLeft_File As System.Windows.Forms.Button
     Friend WithEvents btnMidLeft_File As System.Windows.Forms.Button
-    Friend WithEvents btnMidRight_Right As System.Windows.Forms.Button
+    Friend WithEvents btnMidRight_File As System.Windows.Forms.Button
     Friend WithEvents btnMidCenter_File As System.Windows.Forms.Button
     Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
     Friend WithEvents btnTopLeft_Info As System.Windows.Forms.Button

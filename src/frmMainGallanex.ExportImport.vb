@@ -659,7 +659,7 @@ Partial Public Class frmMainGallanex
         pbGBA.Image = Nothing
 
         ' Shows the logo and icon side and hides the GBA box.
-        toogleDSScreen(True)
+        toggleDSScreen(True)
 
         cbCrop_Ico01.Checked = True
         cbCrop_Ico02.Checked = True
@@ -705,7 +705,7 @@ Partial Public Class frmMainGallanex
     ''' Side A shows logo and icon, side B shows file and info. Exactly two DS boxes are visible and
     ''' the GBA box is always hidden.
     ''' </summary>
-    Private Sub toogleDSScreen(ByVal bSideA As Boolean)
+    Private Sub toggleDSScreen(ByVal bSideA As Boolean)
 
         If bSideA Then
             pbFile.Visible = False
@@ -725,7 +725,7 @@ Partial Public Class frmMainGallanex
     ''' <summary>
     ''' Turning GBA off always returns to side A, whichever side was shown before.
     ''' </summary>
-    Private Sub toogleGBAScreen(ByVal bOn As Boolean)
+    Private Sub toggleGBAScreen(ByVal bOn As Boolean)
 
         If bOn Then
             pbLogo.Visible = False
@@ -734,7 +734,7 @@ Partial Public Class frmMainGallanex
             pbInfo.Visible = False
             pbGBA.Visible = True
         Else
-            toogleDSScreen(True)
+            toggleDSScreen(True)
             pbGBA.Visible = False
         End If
 

@@ -776,7 +776,7 @@ Partial Public Class frmMainGallanex
         dsFile.ImageAlignment = Alignment.MiddleCenter
         redrawPB("file")
     End Sub
-    Private Sub btnMidRight_Right_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMidRight_Right.Click
+    Private Sub btnMidRight_File_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMidRight_File.Click
         dsFile.ImageAlignment = Alignment.MiddleRight
         redrawPB("file")
     End Sub

@@ -116,7 +116,7 @@ Public Class ScreenJobTests
 
                    UI.Click(f, "btnBottomRight_File_Click", f.btnBottomRight_File)
                    Assert.Equal("X:64" & vbNewLine & "Y:96", f.lblShift_File.Text)
-                   UI.Click(f, "btnMidRight_Right_Click", f.btnMidRight_Right)
+                   UI.Click(f, "btnMidRight_File_Click", f.btnMidRight_File)
                    Assert.Equal(48, ds.iYShift)
                    UI.Click(f, "btnTopLeft_File_Click", f.btnTopLeft_File)
                    Assert.Equal(0, ds.iXShift + ds.iYShift)
