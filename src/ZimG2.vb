@@ -3,7 +3,7 @@ Public Class ZimG2
     Protected iMWidth As Integer = 256
     Protected iMHeight As Integer = 192
     Protected bDrawBG As Boolean = True
-    Protected cBGCara As Color = Color.White
+    Protected cBGColor As Color = Color.White
     Protected iScale As Double = 100
 
     ''' <summary>
@@ -53,7 +53,7 @@ Public Class ZimG2
         imMyImage = imImage
         iMWidth = iMaxWidth
         iMHeight = iMaxHeight
-        cBGCara = cBackgroundColor
+        cBGColor = cBackgroundColor
     End Sub
 #End Region
 
@@ -122,10 +122,10 @@ Public Class ZimG2
     ''' <remarks></remarks>
     Property BackgroundColor As Color
         Get
-            Return cBGCara
+            Return cBGColor
         End Get
         Set(value As Color)
-            cBGCara = value
+            cBGColor = value
         End Set
     End Property
     ''' <summary>
@@ -400,7 +400,7 @@ Public Class ZimG2
         Dim iYStartPos As Integer = 0
         Dim iWidth As Integer
         Dim iHeight As Integer
-        Dim iStartWidth, iStartHeigth As Integer
+        Dim iStartWidth, iStartHeight As Integer
         ' Without the 24-bit flag, the plain Bitmap constructor gives 32bpp ARGB.
         If b24Bit Then
             bmMyBitmap = New Bitmap(iMWidth, iMHeight, Imaging.PixelFormat.Format24bppRgb)
@@ -418,7 +418,7 @@ Public Class ZimG2
                 iWidth = iMWidth : iHeight = iMHeight
 
             End If
-            iStartWidth = iWidth : iStartHeigth = iHeight
+            iStartWidth = iWidth : iStartHeight = iHeight
 
             ' zum nachberechnen von Scale
             Select Case smSizeMode
@@ -450,7 +450,7 @@ Public Class ZimG2
             If iScale > 1000 Then
                 iScale = 1000
                 iWidth = iStartWidth * 10
-                iHeight = iStartHeigth * 10
+                iHeight = iStartHeight * 10
             End If
             If iScale < 0 Then
                 iScale = 0
@@ -470,7 +470,7 @@ Public Class ZimG2
 
             If bDrawBG Then
                 ' The fill reaches 5 pixels past every edge. The clip limits it to the bitmap.
-                Using sbBG As New SolidBrush(cBGCara)
+                Using sbBG As New SolidBrush(cBGColor)
                     gpMyGraphic.FillRectangle(sbBG, -5, -5, iMWidth + (2 * 5), iMHeight + (2 * 5))
                 End Using
             End If

@@ -1,8 +1,8 @@
 Partial Public Class frmMainGallanex
     Inherits System.Windows.Forms.Form
 
-    Private a As Integer
-    Private c As Integer
+    Private pboxDragOffsetX As Integer
+    Private pboxDragOffsetY As Integer
 
     Private Sub cbLink_File_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLink_File.CheckedChanged
         ' Runs only when File is being linked and Info is not linked yet. It copies File's
@@ -40,19 +40,19 @@ Partial Public Class frmMainGallanex
     End Sub
 
     Private Sub btnImport_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
-        Dim ch As DialogResult
+        Dim result As DialogResult
 
         ' Only "zh-HK" gets Chinese text. Every other value, including the "en-US" default, falls
         ' through to English.
         If My.Settings.SettingLanguage = "zh-HK" Then
             'Traditional Chinese version
-            ch = MessageBox.Show("這樣會重設所有項目，要繼續執行?", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            result = MessageBox.Show("這樣會重設所有項目，要繼續執行?", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         Else
-            ch = MessageBox.Show("Reset all settings?", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            result = MessageBox.Show("Reset all settings?", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         End If
 
 
-        If ch = Windows.Forms.DialogResult.Yes Then
+        If result = Windows.Forms.DialogResult.Yes Then
 
             ' Description that displays above the dialog box control.
             If My.Settings.SettingLanguage = "zh-HK" Then
@@ -62,11 +62,11 @@ Partial Public Class frmMainGallanex
                 FolderDialog.Description = "Please select a folder having R4DS theme"
             End If
 
-            ' ch is reused for the folder dialog. Only OK resets and imports, so cancelling changes
-            ' nothing after the reset was confirmed.
-            ch = FolderDialog.ShowDialog()
+            ' result is reused for the folder dialog. Only OK resets and imports, so cancelling
+            ' changes nothing after the reset was confirmed.
+            result = FolderDialog.ShowDialog()
 
-            If ch = System.Windows.Forms.DialogResult.OK Then
+            If result = System.Windows.Forms.DialogResult.OK Then
                 Dim folderName As String
                 folderName = FolderDialog.SelectedPath
 
@@ -111,22 +111,22 @@ Partial Public Class frmMainGallanex
         If pboxMouseDwn = True And e.Button = Windows.Forms.MouseButtons.Left Then
             ' Offsets are measured from mousePt, not from the previous move, so every move
             ' recomputes from the stored start values.
-            a = e.X - mousePt.X
-            c = e.Y - mousePt.Y
+            pboxDragOffsetX = e.X - mousePt.X
+            pboxDragOffsetY = e.Y - mousePt.Y
             If bShift = True Then
                 ' Shift-dragging always switches the image to Scale size mode.
                 moZDS.ImageSizeMode = ZimG2.SizeMode.Scale
                 ' "/" is floating division, so every 10 px of vertical drag changes scale by 1.
-                ' Example: start 1.0, drag up 5 px gives c = -5 and scale 1.5. Dragging down 10 px
-                ' gives 0.
-                moZDS.Scale = pboxDragScale - c / 10
+                ' Example: start 1.0, drag up 5 px gives pboxDragOffsetY = -5 and scale 1.5.
+                ' Dragging down 10 px gives 0.
+                moZDS.Scale = pboxDragScale - pboxDragOffsetY / 10
                 redrawPB(moPB)
             Else
                 ' A plain drag always switches to Custom alignment, and the pixel offsets are
                 ' added to the shifts stored at the start.
                 moZDS.ImageAlignment = ZimG2.Alignment.Custom
-                moZDS.iXShift = pboxDragX + a
-                moZDS.iYShift = pboxDragY + c
+                moZDS.iXShift = pboxDragX + pboxDragOffsetX
+                moZDS.iYShift = pboxDragY + pboxDragOffsetY
                 redrawPB(moPB)
             End If
         End If

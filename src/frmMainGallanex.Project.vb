@@ -187,7 +187,7 @@ Partial Public Class frmMainGallanex
                     objWriter.WriteLine(sHeader(i) & ".bg=" & ds.DrawBackground)
                     objWriter.WriteLine(sHeader(i) & ".bgcolor=" & ColorToHEX(ds.BackgroundColor))
                     ' Panels 1-5 carry mask settings, while icons 6-8 only carry a crop flag.
-                    ' loadProj checks bIsIcon to tell the two apart.
+                    ' loadProj checks bIsPanel to tell the two apart.
                     If i < 6 Then
                         objWriter.WriteLine(sHeader(i) & ".mask=" & ds.IsDrawMask)
                         objWriter.WriteLine(sHeader(i) & ".masktrans=" & ds.MaskTrans)
@@ -241,30 +241,30 @@ Partial Public Class frmMainGallanex
     Private Sub loadProj(ByVal sFile As String)
         Dim sLoad As String
         Dim s() As String = New String(1) {}
-        Dim sTemp As String
+        Dim sSection As String
         Dim sHeader() As String = New String() {"system", "logo", "icon", "file", "info", "gba", "ico01", "ico02", "ico03"}
         Dim bLoadOK As Boolean
-        Dim oT As String
-        Dim txtLinkValue As String
+        Dim sOldFileMsg As String
+        Dim sKey As String
 
         If My.Settings.SettingLanguage = "zh-HK" Then
-            oT = "這是舊版本的檔案，請先使用轉換器將檔案轉換。" & vbCrLf & _
+            sOldFileMsg = "這是舊版本的檔案，請先使用轉換器將檔案轉換。" & vbCrLf & _
             "檔案不會被載入。"
         Else
-            oT = "This file is old version, please use convertor to convert the file first." & vbCrLf & _
+            sOldFileMsg = "This file is old version, please use convertor to convert the file first." & vbCrLf & _
             "File will NOT be loaded."
         End If
 
         Dim cbLinkGBA As New CheckBox 'dummy for GBA handle
         Dim bHasError As Boolean = False
-        Dim bIsIcon As Boolean
+        Dim bIsPanel As Boolean
 
         If sFile.Trim = "" Then Exit Sub
 
         ' Files ending in ".r4tc" are the old format and are refused before opening. The match is
         ' case-sensitive.
         If sFile.EndsWith(".r4tc") = True Then
-            MessageBox.Show(oT, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(sOldFileMsg, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
@@ -283,10 +283,10 @@ Partial Public Class frmMainGallanex
                     ' Everything after the first "=" is the value, so a path or title may itself
                     ' contain "=".
                     s = sLoad.Split(New Char() {"="c}, 2)
-                    sTemp = s(0).Split("."c)(0)
+                    sSection = s(0).Split("."c)(0)
                     ' A line with no "." in its key, including a blank line, throws here. That
                     ' ends the whole load, and the settings read before it stay applied.
-                    txtLinkValue = s(0).Split("."c)(1)
+                    sKey = s(0).Split("."c)(1)
 
                     Dim ds As ZimG2
                     Dim txtImgPath As TextBox
@@ -297,9 +297,9 @@ Partial Public Class frmMainGallanex
                     Dim lblBG As Label
 
                     bLoadOK = True
-                    bIsIcon = True
+                    bIsPanel = True
 
-                    Select Case sTemp
+                    Select Case sSection
                         Case sHeader(1)
                             txtImgPath = txtImgPath_Logo
                             cbMask = cbMask_Logo
@@ -353,39 +353,39 @@ Partial Public Class frmMainGallanex
                             lblBG = lblBG_Ico01
                             ds = New ZimG2
                             ds = dsIcon.iconGame
-                            bIsIcon = False
+                            bIsPanel = False
                         Case sHeader(7)
                             txtImgPath = txtImgPath_Ico02
                             cbMask = cbCrop_Ico02
                             lblBG = lblBG_Ico02
                             ds = New ZimG2
                             ds = dsIcon.iconMedia
-                            bIsIcon = False
+                            bIsPanel = False
                         Case sHeader(8)
                             txtImgPath = txtImgPath_Ico03
                             cbMask = cbCrop_Ico03
                             lblBG = lblBG_Ico03
                             ds = New ZimG2
                             ds = dsIcon.iconSlot2
-                            bIsIcon = False
+                            bIsPanel = False
                         ' This also catches "system", which has no image settings and is handled
                         ' in the Else below.
                         Case Else
                             bLoadOK = False
-                            bIsIcon = False
+                            bIsPanel = False
                     End Select
                     If bLoadOK Then
                         s(1) = s(1).Trim
-                        Select Case txtLinkValue
+                        Select Case sKey
                             Case "imagepath"
                                 txtImgPath.Text = s(1)
                                 ' An empty path clears the text box but loads no image, so the
                                 ' previous image stays.
                                 If s(1).Length > 0 Then
-                                    If bIsIcon Then
-                                        loadImgToPB(sTemp, s(1))
+                                    If bIsPanel Then
+                                        loadImgToPB(sSection, s(1))
                                     Else
-                                        loadImgToIco(sTemp, s(1))
+                                        loadImgToIco(sSection, s(1))
                                     End If
                                 End If
                             Case "24bit"
@@ -406,7 +406,7 @@ Partial Public Class frmMainGallanex
                                 ';//////////////////////////////////////////////////////////////////////////
                                 ';/ for transparency linking
                                 ';/
-                                Select Case sTemp
+                                Select Case sSection
                                     Case "ico01"
                                         cbTrans_Ico01.Checked = CBool(s(1))
                                         ' The transparency box is the inverse of DrawBackground:
@@ -426,31 +426,31 @@ Partial Public Class frmMainGallanex
                                 ds.BackgroundColor = HexToColor(s(1))
                                 lblBG.BackColor = ds.BackgroundColor
                             Case "mask" 'and icon "crop" share same object
-                                ' bIsIcon is True only for the five panels. Mask keys under
+                                ' bIsPanel is True only for the five panels. Mask keys under
                                 ' ico01-ico03 are ignored.
-                                If bIsIcon Then ds.IsDrawMask = CBool(s(1))
+                                If bIsPanel Then ds.IsDrawMask = CBool(s(1))
                             Case "masktrans"
-                                If bIsIcon Then ds.MaskTrans = CInt(s(1))
+                                If bIsPanel Then ds.MaskTrans = CInt(s(1))
                             Case "maskcolor"
-                                If bIsIcon Then ds.MaskColor = HexToColor(s(1))
+                                If bIsPanel Then ds.MaskColor = HexToColor(s(1))
                             Case "maskheight"
-                                If bIsIcon Then ds.MaskHeight = CInt(s(1))
+                                If bIsPanel Then ds.MaskHeight = CInt(s(1))
                             Case "maskwidth"
-                                If bIsIcon Then ds.MaskWidth = CInt(s(1))
+                                If bIsPanel Then ds.MaskWidth = CInt(s(1))
                             Case "maskx"
-                                If bIsIcon Then ds.MaskX = CInt(s(1))
+                                If bIsPanel Then ds.MaskX = CInt(s(1))
                             Case "masky"
-                                If bIsIcon Then ds.MaskY = CInt(s(1))
+                                If bIsPanel Then ds.MaskY = CInt(s(1))
                             Case "link"
                                 ' Link is only kept for logo and file. A gba link line is read but
                                 ' ignored.
-                                If sTemp = "logo" Or sTemp = "file" Then
+                                If sSection = "logo" Or sSection = "file" Then
                                     cbLink.Checked = CBool(s(1))
                                 End If
                             Case "crop"
-                                If bIsIcon = False Then
+                                If bIsPanel = False Then
                                     cbMask.Checked = CBool(s(1))
-                                    Select Case sTemp
+                                    Select Case sSection
                                         Case "ico01"
                                             dsIcon.CropGameIcon = CBool(s(1))
                                         Case "ico02"
@@ -462,10 +462,10 @@ Partial Public Class frmMainGallanex
                         End Select
                     Else
                         ' Keys from any other unknown section are dropped without an error.
-                        If sTemp = "system" Then
+                        If sSection = "system" Then
                             'header.key, property
                             s(1) = s(1).Trim
-                            loadR4Setting(txtLinkValue, s(1))
+                            loadR4Setting(sKey, s(1))
                         End If
                     End If
                 End If
@@ -538,22 +538,22 @@ Partial Public Class frmMainGallanex
     ''' </summary>
     Private Sub loadImgToIco(ByVal sPB As String, ByVal sPath As String)
         sPB = sPB.ToUpper
-        Dim pb As TextBox
+        Dim txtImgPath As TextBox
         Select Case sPB
             Case "ICO01"
-                pb = txtImgPath_Ico01
+                txtImgPath = txtImgPath_Ico01
             Case "ICO02"
-                pb = txtImgPath_Ico02
+                txtImgPath = txtImgPath_Ico02
             Case "ICO03"
-                pb = txtImgPath_Ico03
+                txtImgPath = txtImgPath_Ico03
             Case Else
                 Exit Sub
         End Select
         Try
             ' The box is cleared first, so it only shows the path once setIcon has succeeded.
-            pb.Text = ""
+            txtImgPath.Text = ""
             dsIcon.setIcon(sPB, sPath)
-            pb.Text = sPath
+            txtImgPath.Text = sPath
         Catch ex As Exception
             ' Resets the icon to empty if loading fails. If this call also throws, the exception
             ' goes back to the caller.

@@ -10,16 +10,16 @@ Partial Public Class frmMainGallanex
     ''' </summary>
     Private Sub redrawIco(ByVal sIco As String)
         Dim dsIco As ZimG2, nXShift As Integer, nYShift As Integer, bCrop As Boolean
-        Dim sbANows As ScrollBar, sbAEw As ScrollBar, sbAScale As ScrollBar
+        Dim sbXShift As ScrollBar, sbYShift As ScrollBar, sbScale As ScrollBar
         Dim lblScale As Label, lblShift As Label
         Dim nIcoWidth As Integer, nIcoHeight As Integer
 
         Select Case sIco.ToUpper
             Case "GAME"
                 dsIco = dsIcon.iconGame
-                sbANows = sbXShift_Ico01
-                sbAEw = sbYShift_Ico01
-                sbAScale = sbScale_Ico01
+                sbXShift = sbXShift_Ico01
+                sbYShift = sbYShift_Ico01
+                sbScale = sbScale_Ico01
                 lblScale = lblScale_Ico01
                 lblShift = lblShift_Ico01
                 nXShift = dsIcon.iconGameXShift
@@ -27,9 +27,9 @@ Partial Public Class frmMainGallanex
                 bCrop = cbCrop_Ico01.Checked
             Case "MEDIA"
                 dsIco = dsIcon.iconMedia
-                sbANows = sbXShift_Ico02
-                sbAEw = sbYShift_Ico02
-                sbAScale = sbScale_Ico02
+                sbXShift = sbXShift_Ico02
+                sbYShift = sbYShift_Ico02
+                sbScale = sbScale_Ico02
                 lblScale = lblScale_Ico02
                 lblShift = lblShift_Ico02
                 nXShift = dsIcon.iconMediaXShift
@@ -37,9 +37,9 @@ Partial Public Class frmMainGallanex
                 bCrop = cbCrop_Ico02.Checked
             Case "SLOT2"
                 dsIco = dsIcon.iconSlot2
-                sbANows = sbXShift_Ico03
-                sbAEw = sbYShift_Ico03
-                sbAScale = sbScale_Ico03
+                sbXShift = sbXShift_Ico03
+                sbYShift = sbYShift_Ico03
+                sbScale = sbScale_Ico03
                 lblScale = lblScale_Ico03
                 lblShift = lblShift_Ico03
                 nXShift = dsIcon.iconSlot2XShift
@@ -57,7 +57,7 @@ Partial Public Class frmMainGallanex
 
         ' Reset : Scale Value
         Dim nScale As Integer = dsIco.Scale
-        sbAScale.Value = nScale
+        sbScale.Value = nScale
         lblScale.Text = nScale & "%"
 
         ' Reset : X, Y Shift SB & Labels
@@ -78,10 +78,10 @@ Partial Public Class frmMainGallanex
 
             ' Maximum is assigned before Value, and Value is pinned to 0..Maximum as in redrawPB,
             ' because a shift kept from a larger icon can fall outside the new range.
-            sbANows.Maximum = nIcoWidth + 82
-            sbANows.Value = Math.Min(Math.Max(nIcoWidth + nXShift, 0), sbANows.Maximum)
-            sbAEw.Maximum = nIcoHeight + 81
-            sbAEw.Value = Math.Min(Math.Max(nIcoHeight + nYShift, 0), sbAEw.Maximum)
+            sbXShift.Maximum = nIcoWidth + 82
+            sbXShift.Value = Math.Min(Math.Max(nIcoWidth + nXShift, 0), sbXShift.Maximum)
+            sbYShift.Maximum = nIcoHeight + 81
+            sbYShift.Value = Math.Min(Math.Max(nIcoHeight + nYShift, 0), sbYShift.Maximum)
 
             lblShift.Text = "X:" & nXShift & vbNewLine & "Y:" & nYShift
         End If
@@ -98,7 +98,7 @@ Partial Public Class frmMainGallanex
     Private Sub redrawPB(ByVal sPB As String)
         Dim dsPB As ZDS2, nScale As Double
         Dim lblScale As Label, lblShift As Label
-        Dim sbANows As ScrollBar, sbAEw As ScrollBar, sbAScale As ScrollBar, tbAScale As TrackBar
+        Dim sbXShift As ScrollBar, sbYShift As ScrollBar, sbScale As ScrollBar, tbScale As TrackBar
         Dim pbScreen As PictureBox, pbView As PictureBox
         ' Misc
         Dim nWidth As Integer, nHeight As Integer, nCVal As Integer
@@ -109,10 +109,10 @@ Partial Public Class frmMainGallanex
                 pbView = pbLogoV
                 dsPB = New clsLogo
                 dsPB = dsLogo
-                sbANows = sbXShift_Logo
-                sbAEw = sbYShift_Logo
-                sbAScale = sbScale_Logo
-                tbAScale = tBarLogo
+                sbXShift = sbXShift_Logo
+                sbYShift = sbYShift_Logo
+                sbScale = sbScale_Logo
+                tbScale = tBarLogo
                 lblScale = lblScale_Logo
                 lblShift = lblShift_Logo
             Case "ICON"
@@ -120,10 +120,10 @@ Partial Public Class frmMainGallanex
                 pbView = pbIconV
                 dsPB = New clsIcon
                 dsPB = dsIcon
-                sbANows = sbXShift_Icon
-                sbAEw = sbYShift_Icon
-                sbAScale = sbScale_Icon
-                tbAScale = tBarIcon
+                sbXShift = sbXShift_Icon
+                sbYShift = sbYShift_Icon
+                sbScale = sbScale_Icon
+                tbScale = tBarIcon
                 lblScale = lblScale_Icon
                 lblShift = lblShift_Icon
             Case "FILE"
@@ -131,10 +131,10 @@ Partial Public Class frmMainGallanex
                 pbView = pbFileV
                 dsPB = New clsBK1
                 dsPB = dsFile
-                sbANows = sbXShift_File
-                sbAEw = sbYShift_File
-                sbAScale = sbScale_File
-                tbAScale = tBarFile
+                sbXShift = sbXShift_File
+                sbYShift = sbYShift_File
+                sbScale = sbScale_File
+                tbScale = tBarFile
                 lblScale = lblScale_File
                 lblShift = lblShift_File
             Case "INFO"
@@ -142,10 +142,10 @@ Partial Public Class frmMainGallanex
                 pbView = pbInfoV
                 dsPB = New clsBK2
                 dsPB = dsInfo
-                sbANows = sbXShift_Info
-                sbAEw = sbYShift_Info
-                sbAScale = sbScale_Info
-                tbAScale = tBarInfo
+                sbXShift = sbXShift_Info
+                sbYShift = sbYShift_Info
+                sbScale = sbScale_Info
+                tbScale = tBarInfo
                 lblScale = lblScale_Info
                 lblShift = lblShift_Info
             Case "GBA"
@@ -153,10 +153,10 @@ Partial Public Class frmMainGallanex
                 pbView = pbGBAV
                 dsPB = New clsGBA
                 dsPB = dsGBA
-                sbANows = sbXShift_GBA
-                sbAEw = sbYShift_GBA
-                sbAScale = sbScale_GBA
-                tbAScale = tBarGBA
+                sbXShift = sbXShift_GBA
+                sbYShift = sbYShift_GBA
+                sbScale = sbScale_GBA
+                tbScale = tBarGBA
                 lblScale = lblScale_GBA
                 lblShift = lblShift_GBA
             Case Else
@@ -173,9 +173,9 @@ Partial Public Class frmMainGallanex
         pbView.Image = dsPB.getDSBMP(False, PixelFormat.Format16bppRgb555)
 
         nScale = dsPB.Scale
-        sbAScale.Value = nScale
+        sbScale.Value = nScale
         ' The track bar holds the scale in tenths of a percent. For example, 100% becomes 1000.
-        tbAScale.Value = nScale * 10
+        tbScale.Value = nScale * 10
         lblScale.Text = nScale & "%"
 
         ' Without an image there is no size to base the shift ranges on, so the shift controls are
@@ -188,7 +188,7 @@ Partial Public Class frmMainGallanex
 
             ' Maximum is set before the Value below, so a value computed from a larger image fits
             ' the new range.
-            sbANows.Maximum = nWidth + 265
+            sbXShift.Maximum = nWidth + 265
 
             ' The scrollbar position is the floored width plus the shift, so position 0 is a shift
             ' equal to minus the width. For example, a width of 300 with a shift of -20 gives 280,
@@ -197,24 +197,24 @@ Partial Public Class frmMainGallanex
             nCVal = nWidth + dsPB.iXShift
             Select Case nCVal
                 Case Is < 0
-                    sbANows.Value = 0
-                Case Is >= sbANows.Maximum
-                    sbANows.Value = sbANows.Maximum
+                    sbXShift.Value = 0
+                Case Is >= sbXShift.Maximum
+                    sbXShift.Value = sbXShift.Maximum
                 Case Else
-                    sbANows.Value = nCVal
+                    sbXShift.Value = nCVal
             End Select
 
             nCVal = nHeight + dsPB.iYShift
             ' Maximum is set before the clamp compares against it. For example, a height of 150
             ' floors to 192 and gives a Maximum of 393, and a shift of -20 maps to 172.
-            sbAEw.Maximum = nHeight + 201
+            sbYShift.Maximum = nHeight + 201
             Select Case nCVal
                 Case Is < 0
-                    sbAEw.Value = 0
-                Case Is >= sbAEw.Maximum
-                    sbAEw.Value = sbAEw.Maximum
+                    sbYShift.Value = 0
+                Case Is >= sbYShift.Maximum
+                    sbYShift.Value = sbYShift.Maximum
                 Case Else
-                    sbAEw.Value = nCVal
+                    sbYShift.Value = nCVal
             End Select
 
             lblShift.Text = "X:" & dsPB.iXShift & vbNewLine & "Y:" & dsPB.iYShift
@@ -596,13 +596,13 @@ Partial Public Class frmMainGallanex
         If e.Type = ScrollEventType.EndScroll Then
             ' The icon's width is floored at 73 to match redrawIco's scrollbar encoding, so the
             ' value minus the width is the shift.
-            Dim N As Object = e.NewValue - IIf(dsIcon.iconGame.iRWidth < 73, 73, dsIcon.iconGame.iRWidth)
+            Dim nShift As Integer = e.NewValue - IIf(dsIcon.iconGame.iRWidth < 73, 73, dsIcon.iconGame.iRWidth)
             ' The same checkbox decides where redrawIco reads the shift back from, so both must
             ' test cbCrop_Ico01.
             If cbCrop_Ico01.Checked Then
-                dsIcon.iconGame.iXShift = N
+                dsIcon.iconGame.iXShift = nShift
             Else
-                dsIcon.iconGameXShift = N
+                dsIcon.iconGameXShift = nShift
             End If
             Application.DoEvents()
             redrawIco("game")
@@ -611,11 +611,11 @@ Partial Public Class frmMainGallanex
     Private Sub sbYShift_Ico01_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbYShift_Ico01.Scroll
         If e.Type = ScrollEventType.EndScroll Then
             ' The icon's height is floored at 72 to match redrawIco's scrollbar encoding.
-            Dim N As Object = e.NewValue - IIf(dsIcon.iconGame.iRHeight < 72, 72, dsIcon.iconGame.iRHeight)
+            Dim nShift As Integer = e.NewValue - IIf(dsIcon.iconGame.iRHeight < 72, 72, dsIcon.iconGame.iRHeight)
             If cbCrop_Ico01.Checked Then
-                dsIcon.iconGame.iYShift = N
+                dsIcon.iconGame.iYShift = nShift
             Else
-                dsIcon.iconGameYShift = N
+                dsIcon.iconGameYShift = nShift
             End If
             Application.DoEvents()
             redrawIco("game")
@@ -636,13 +636,13 @@ Partial Public Class frmMainGallanex
 #Region "TV - Media Icon Controls"
     Private Sub sbXShift_Ico02_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbXShift_Ico02.Scroll
         If e.Type = ScrollEventType.EndScroll Then
-            Dim N As Object = e.NewValue - IIf(dsIcon.iconMedia.iRWidth < 73, 73, dsIcon.iconMedia.iRWidth)
+            Dim nShift As Integer = e.NewValue - IIf(dsIcon.iconMedia.iRWidth < 73, 73, dsIcon.iconMedia.iRWidth)
             ' With cropping on, the shift is kept on the image. Otherwise it is the icon's
             ' placement on the Icon screen.
             If cbCrop_Ico02.Checked Then
-                dsIcon.iconMedia.iXShift = N
+                dsIcon.iconMedia.iXShift = nShift
             Else
-                dsIcon.iconMediaXShift = N
+                dsIcon.iconMediaXShift = nShift
             End If
             Application.DoEvents()
             redrawIco("media")
@@ -650,11 +650,11 @@ Partial Public Class frmMainGallanex
     End Sub
     Private Sub sbYShift_Ico02_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbYShift_Ico02.Scroll
         If e.Type = ScrollEventType.EndScroll Then
-            Dim N As Object = e.NewValue - IIf(dsIcon.iconMedia.iRHeight < 72, 72, dsIcon.iconMedia.iRHeight)
+            Dim nShift As Integer = e.NewValue - IIf(dsIcon.iconMedia.iRHeight < 72, 72, dsIcon.iconMedia.iRHeight)
             If cbCrop_Ico02.Checked Then
-                dsIcon.iconMedia.iYShift = N
+                dsIcon.iconMedia.iYShift = nShift
             Else
-                dsIcon.iconMediaYShift = N
+                dsIcon.iconMediaYShift = nShift
             End If
             Application.DoEvents()
             redrawIco("media")
@@ -681,13 +681,13 @@ Partial Public Class frmMainGallanex
 #Region "TV - Slot-2 Icon Controls"
     Private Sub sbXShift_Ico03_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbXShift_Ico03.Scroll
         If e.Type = ScrollEventType.EndScroll Then
-            Dim N As Object = e.NewValue - IIf(dsIcon.iconSlot2.iRWidth < 73, 73, dsIcon.iconSlot2.iRWidth)
+            Dim nShift As Integer = e.NewValue - IIf(dsIcon.iconSlot2.iRWidth < 73, 73, dsIcon.iconSlot2.iRWidth)
             ' Where the shift is stored must match where redrawIco reads it back, under the same
             ' checkbox.
             If cbCrop_Ico03.Checked Then
-                dsIcon.iconSlot2.iXShift = N
+                dsIcon.iconSlot2.iXShift = nShift
             Else
-                dsIcon.iconSlot2XShift = N
+                dsIcon.iconSlot2XShift = nShift
             End If
             Application.DoEvents()
             redrawIco("slot2")
@@ -695,11 +695,11 @@ Partial Public Class frmMainGallanex
     End Sub
     Private Sub sbYShift_Ico03_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbYShift_Ico03.Scroll
         If e.Type = ScrollEventType.EndScroll Then
-            Dim N As Object = e.NewValue - IIf(dsIcon.iconSlot2.iRHeight < 72, 72, dsIcon.iconSlot2.iRHeight)
+            Dim nShift As Integer = e.NewValue - IIf(dsIcon.iconSlot2.iRHeight < 72, 72, dsIcon.iconSlot2.iRHeight)
             If cbCrop_Ico03.Checked Then
-                dsIcon.iconSlot2.iYShift = N
+                dsIcon.iconSlot2.iYShift = nShift
             Else
-                dsIcon.iconSlot2YShift = N
+                dsIcon.iconSlot2YShift = nShift
             End If
             Application.DoEvents()
             redrawIco("slot2")
