@@ -78,7 +78,6 @@ Public MustInherit Class ZDS2
             Me.initMyGraphic(bmDSScreen)
             Me.gpMyGraphic.DrawString(Me.sLbl(iPos), fntTmp, sbrTmp, iPosX, iPosY)
             Me.gpMyGraphic.Dispose()
-            sbrTmp.Dispose()
         Catch ex As Exception
             Me.errorBox(ex.Message, "ZimG2")
         Finally

@@ -222,7 +222,7 @@ Public Class ZimG2
     ''' gives 256x256 first, then 192x192.
     ''' </summary>
     Friend Sub FitImgSize(ByRef iWidth As Integer, ByRef iHeight As Integer)
-        Dim iTmpH, iTmpW, iTmpHeight, iTmpWidth As Integer
+        Dim iTmpW, iTmpHeight, iTmpWidth As Integer
         iTmpWidth = iWidth
         iTmpHeight = iHeight
         Try
@@ -233,7 +233,6 @@ Public Class ZimG2
             iHeight = CInt(iTmpHeight * (iMWidth / iTmpWidth))
 
             'Try fit height
-            iTmpH = iMHeight
             iTmpW = CInt(iTmpWidth * (iMHeight / iTmpHeight))
 
             If iHeight > iMHeight Then
@@ -303,7 +302,6 @@ Public Class ZimG2
     Friend Sub initMyGraphic(ByRef b As Bitmap)
         ' Drawing is clipped to the target size, so shapes that reach past the edges leave no mark
         ' outside it.
-        gpMyGraphic = Nothing
         gpMyGraphic = Graphics.FromImage(b)
         ' Both branches keep bicubic interpolation. QuickDraw only changes smoothing and
         ' compositing.

@@ -138,7 +138,6 @@ Public Class clsIcon
     ''' 61-134, one pixel around the icon at (10,62) to (82,133).
     ''' </summary>
     Sub drawIconsBoundary(ByVal cColor As Color)
-        Dim x, y As Integer
         Dim myPen As New Pen(cColor)
         Try
             initMyGraphic(bmDSScreen)

@@ -18,27 +18,22 @@ Partial Public Class frmMainGallanex
         Select Case sPB.ToUpper
             Case "LOGO"
                 picturebox = pbLogo
-                dscreen = New clsLogo
                 dscreen = dsLogo
                 imagepath = txtImgPath_Logo
             Case "ICON"
                 picturebox = pbIcon
-                dscreen = New clsIcon
                 dscreen = dsIcon
                 imagepath = txtImgPath_Icon
             Case "FILE"
                 picturebox = pbFile
-                dscreen = New clsBK1
                 dscreen = dsFile
                 imagepath = txtImgPath_File
             Case "INFO"
                 picturebox = pbInfo
-                dscreen = New clsBK2
                 dscreen = dsInfo
                 imagepath = txtImgPath_Info
             Case "GBA"
                 picturebox = pbGBA
-                dscreen = New clsGBA
                 dscreen = dsGBA
                 imagepath = txtImgPath_GBA
             Case Else
@@ -468,8 +463,7 @@ Partial Public Class frmMainGallanex
         ' Expects an opaque colour, so the alpha byte gives eight hex digits and dropping the
         ' first two leaves RRGGBB. For Brown, ToArgb is FFA52A2A, giving "ffa52a2a" and then
         ' "a52a2a", with no '#' and in lowercase.
-        Dim temp As String = cColor.ToArgb.ToString("x").Substring(2)
-        Return temp
+        Return cColor.ToArgb.ToString("x").Substring(2)
     End Function
 #End Region
 #Region "Convert HEX to color"

@@ -181,23 +181,20 @@ Partial Public Class frmMainGallanex
     End Sub
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
-        Dim tmp As String
-        tmp = txtExportPath.Text
-
         ' Blank or whitespace-only paths are refused and focus returns to the box. Otherwise the
         ' untrimmed text is what the export routines receive.
         If txtExportPath.Text.Trim().Length > 0 Then
             ' Exports run in the order BMP, INI, preview, each only if its box is checked.
             If cbExptBMP.Checked Then
-                exportBMP(tmp)
+                exportBMP(txtExportPath.Text)
             End If
 
             If cbExptINI.Checked Then
-                exportINI(tmp)
+                exportINI(txtExportPath.Text)
             End If
 
             If cbExptPreview.Checked Then
-                exportPreview(tmp)
+                exportPreview(txtExportPath.Text)
             End If
 
             ' The completion message appears whenever the path is non-blank, even if no export box

@@ -82,10 +82,7 @@ Partial Public Class frmMainGallanex
             Dim ds As ZimG2
             Dim txtImgPath As TextBox
             Dim cbMask As CheckBox
-            Dim sbMask As ScrollBar
-            Dim lblMask As Label
             Dim cbLink As CheckBox
-            Dim lblBG As Label
             Dim cbLinkGBA As New CheckBox 'dummy for GBA handle
 
             ' sHeader(0) is "system", written separately below. i=0 has no Case and would leave
@@ -96,78 +93,40 @@ Partial Public Class frmMainGallanex
                     Case 1
                         txtImgPath = txtImgPath_Logo
                         cbMask = cbMask_Logo
-                        sbMask = sbMaskTrans_Logo
-                        lblMask = lblMask_Logo
                         cbLink = cbLink_Logo
-                        lblBG = lblBG_Logo
-                        ds = New clsLogo
                         ds = dsLogo
                     Case 2
                         txtImgPath = txtImgPath_Icon
                         cbMask = cbMask_Icon
-                        sbMask = sbMaskTrans_Icon
-                        lblMask = lblMask_Icon
                         cbLink = cbLink_Icon
-                        lblBG = lblBG_Icon
-                        ds = New clsIcon
                         ds = dsIcon
                     Case 3
                         txtImgPath = txtImgPath_File
                         cbMask = cbMask_File
-                        sbMask = sbMaskTrans_File
-                        lblMask = lblMask_File
                         cbLink = cbLink_File
-                        lblBG = lblBG_File
-                        ds = New clsBK1
                         ds = dsFile
                     Case 4
                         txtImgPath = txtImgPath_Info
                         cbMask = cbMask_Info
-                        sbMask = sbMaskTrans_Info
-                        lblMask = lblMask_Info
                         cbLink = cbLink_Info
-                        lblBG = lblBG_Info
-                        ds = New clsBK2
                         ds = dsInfo
                     Case 5
                         txtImgPath = txtImgPath_GBA
                         cbMask = cbMask_GBA
-                        sbMask = sbMaskTrans_GBA
-                        lblMask = lblMask_GBA
                         cbLink = cbLinkGBA
                         cbLink.Checked = False
-                        lblBG = lblBG_GBA
-                        ds = New clsGBA
                         ds = dsGBA
                     Case 6
                         txtImgPath = txtImgPath_Ico01
                         cbMask = cbCrop_Ico01
-                        sbMask = sbMaskTrans_GBA 'no use id only
-                        lblMask = lblMask_GBA 'no use id only
-                        cbLink = cbLinkGBA 'no use id only
-                        cbLink.Checked = False
-                        lblBG = lblBG_Ico01
-                        ds = New ZimG2
                         ds = dsIcon.iconGame
                     Case 7
                         txtImgPath = txtImgPath_Ico02
                         cbMask = cbCrop_Ico02
-                        sbMask = sbMaskTrans_GBA 'no use id only
-                        lblMask = lblMask_GBA 'no use id only
-                        cbLink = cbLinkGBA 'no use id only
-                        cbLink.Checked = False
-                        lblBG = lblBG_Ico02
-                        ds = New ZimG2
                         ds = dsIcon.iconMedia
                     Case 8
                         txtImgPath = txtImgPath_Ico03
                         cbMask = cbCrop_Ico03
-                        sbMask = sbMaskTrans_GBA 'no use id only
-                        lblMask = lblMask_GBA 'no use id only
-                        cbLink = cbLinkGBA 'no use id only
-                        cbLink.Checked = False
-                        lblBG = lblBG_Ico03
-                        ds = New ZimG2
                         ds = dsIcon.iconSlot2
                 End Select
                 ' Always true for the loop above. It stops sHeader(i) and the unset controls being
@@ -291,8 +250,6 @@ Partial Public Class frmMainGallanex
                     Dim ds As ZimG2
                     Dim txtImgPath As TextBox
                     Dim cbMask As CheckBox
-                    Dim sbMask As ScrollBar
-                    Dim lblMask As Label
                     Dim cbLink As CheckBox
                     Dim lblBG As Label
 
@@ -303,69 +260,51 @@ Partial Public Class frmMainGallanex
                         Case sHeader(1)
                             txtImgPath = txtImgPath_Logo
                             cbMask = cbMask_Logo
-                            sbMask = sbMaskTrans_Logo
-                            lblMask = lblMask_Logo
                             cbLink = cbLink_Logo
                             lblBG = lblBG_Logo
-                            ds = New clsLogo
                             ds = dsLogo
                         Case sHeader(2)
                             txtImgPath = txtImgPath_Icon
                             cbMask = cbMask_Icon
-                            sbMask = sbMaskTrans_Icon
-                            lblMask = lblMask_Icon
                             cbLink = cbLink_Icon
                             lblBG = lblBG_Icon
-                            ds = New clsIcon
                             ds = dsIcon
                         Case sHeader(3)
                             txtImgPath = txtImgPath_File
                             cbMask = cbMask_File
-                            sbMask = sbMaskTrans_File
-                            lblMask = lblMask_File
                             cbLink = cbLink_File
                             lblBG = lblBG_File
-                            ds = New clsBK1
                             ds = dsFile
                         Case sHeader(4)
                             txtImgPath = txtImgPath_Info
                             cbMask = cbMask_Info
-                            sbMask = sbMaskTrans_Info
-                            lblMask = lblMask_Info
                             cbLink = cbLink_Info
                             lblBG = lblBG_Info
-                            ds = New clsBK2
                             ds = dsInfo
                         Case sHeader(5)
                             txtImgPath = txtImgPath_GBA
                             cbMask = cbMask_GBA
-                            sbMask = sbMaskTrans_GBA
-                            lblMask = lblMask_GBA
                             ' A spare checkbox, so a gba link line has something to write to
                             ' without touching a real control.
                             cbLink = cbLinkGBA
                             lblBG = lblBG_GBA
-                            ds = New clsGBA
                             ds = dsGBA
                         Case sHeader(6)
                             txtImgPath = txtImgPath_Ico01
                             cbMask = cbCrop_Ico01
                             lblBG = lblBG_Ico01
-                            ds = New ZimG2
                             ds = dsIcon.iconGame
                             bIsPanel = False
                         Case sHeader(7)
                             txtImgPath = txtImgPath_Ico02
                             cbMask = cbCrop_Ico02
                             lblBG = lblBG_Ico02
-                            ds = New ZimG2
                             ds = dsIcon.iconMedia
                             bIsPanel = False
                         Case sHeader(8)
                             txtImgPath = txtImgPath_Ico03
                             cbMask = cbCrop_Ico03
                             lblBG = lblBG_Ico03
-                            ds = New ZimG2
                             ds = dsIcon.iconSlot2
                             bIsPanel = False
                         ' This also catches "system", which has no image settings and is handled

@@ -107,7 +107,6 @@ Partial Public Class frmMainGallanex
             Case "LOGO"
                 pbScreen = pbLogo
                 pbView = pbLogoV
-                dsPB = New clsLogo
                 dsPB = dsLogo
                 sbXShift = sbXShift_Logo
                 sbYShift = sbYShift_Logo
@@ -118,7 +117,6 @@ Partial Public Class frmMainGallanex
             Case "ICON"
                 pbScreen = pbIcon
                 pbView = pbIconV
-                dsPB = New clsIcon
                 dsPB = dsIcon
                 sbXShift = sbXShift_Icon
                 sbYShift = sbYShift_Icon
@@ -129,7 +127,6 @@ Partial Public Class frmMainGallanex
             Case "FILE"
                 pbScreen = pbFile
                 pbView = pbFileV
-                dsPB = New clsBK1
                 dsPB = dsFile
                 sbXShift = sbXShift_File
                 sbYShift = sbYShift_File
@@ -140,7 +137,6 @@ Partial Public Class frmMainGallanex
             Case "INFO"
                 pbScreen = pbInfo
                 pbView = pbInfoV
-                dsPB = New clsBK2
                 dsPB = dsInfo
                 sbXShift = sbXShift_Info
                 sbYShift = sbYShift_Info
@@ -151,7 +147,6 @@ Partial Public Class frmMainGallanex
             Case "GBA"
                 pbScreen = pbGBA
                 pbView = pbGBAV
-                dsPB = New clsGBA
                 dsPB = dsGBA
                 sbXShift = sbXShift_GBA
                 sbYShift = sbYShift_GBA
