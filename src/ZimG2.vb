@@ -514,7 +514,7 @@ Public Class ZimG2
         BottomLeft = 6
         BottomCenter = 7
         BottomRight = 8
-        [Custom] = 9
+        Custom = 9
     End Enum
 
     Public Enum SizeMode

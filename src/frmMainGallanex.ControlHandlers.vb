@@ -150,7 +150,7 @@ Partial Public Class frmMainGallanex
 
 #End Region
 
-#Region "tWebBar Control"
+#Region "TrackBar Control"
 
     Private Sub tBarLogo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tBarLogo.ValueChanged
         ' The slider holds tenths. For example, value 15 gives scale 1.5.

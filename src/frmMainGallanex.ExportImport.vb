@@ -384,8 +384,8 @@ Partial Public Class frmMainGallanex
             objIni.WriteLine(";=====================================================")
             objIni.WriteLine(";= Theme Info")
             objIni.WriteLine("[About]")
-            ' Title and author are written as typed. importINI splits on '=', so an '=' in either
-            ' is read back cut short.
+            ' Title and author are written as typed. importINI splits at the first '=', so an '='
+            ' in either is read back whole.
             objIni.WriteLine("Title=" & txtTitle.Text)
             objIni.WriteLine("Author=" & txtAuthor.Text)
             ' Uses the short date of the current culture, so the format follows the machine's

@@ -21,7 +21,7 @@ Partial Public Class frmMainGallanex
     '---------------------------------------------------------------------------------
 
 
-#Region "(a) Form Control"
+#Region "Form Control"
     Private Sub cbSizeMIco03_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSizeMIco03.SelectedIndexChanged
         ' SelectedIndex is -1 when nothing is selected. Forcing it to 0 raises
         ' SelectedIndexChanged again, so this handler re-enters once, and both passes store 0 and
