@@ -420,9 +420,9 @@ Partial Public Class frmMainGallanex
         Else
             FolderDialog.Description = "Please select a folder to export R4DS theme"
         End If
-        Dim dlgColor As System.Windows.Forms.DialogResult
-        dlgColor = FolderDialog.ShowDialog
-        If dlgColor = Windows.Forms.DialogResult.OK Then
+        Dim dlgFolder As System.Windows.Forms.DialogResult
+        dlgFolder = FolderDialog.ShowDialog
+        If dlgFolder = Windows.Forms.DialogResult.OK Then
             Dim sPath As String = FolderDialog.SelectedPath
             ' The chosen folder is kept only in the text box, which is where btnExDS_Click reads
             ' it.

@@ -438,11 +438,11 @@ Partial Public Class frmMainGallanex
     Private Sub copyDSSettings(ByRef fromDS As ZimG2, ByRef toDS As ZimG2, ByVal bPushUp As Boolean)
         Dim border As Integer
         border = 92
-        Dim numX As Long = 0
+        Dim nLinkOffset As Long = 0
         ' Text that is not numeric counts as 0. Int rounds down, so "3.7" gives 3 and "-3.7" gives
         ' -4. A numeric value too large for a Long throws OverflowException.
         If IsNumeric(txtLinkValue.Text) Then
-            numX = CLng(Int(txtLinkValue.Text))
+            nLinkOffset = CLng(Int(txtLinkValue.Text))
         End If
 
         ' Only placement and drawing settings are copied. MaskX, MaskY, MaskWidth, MaskHeight,
@@ -459,11 +459,11 @@ Partial Public Class frmMainGallanex
         toDS.iXShift = fromDS.iXShift
         If bPushUp Then
             ' Up and down use the same offset with opposite signs, so one of each gets back the
-            ' start. With numX 4, iYShift 10 becomes 10 - 284 + 4 = -270 going up, and -270 + 284
-            ' - 4 = 10 coming back down.
-            toDS.iYShift = CInt(fromDS.iYShift - (192 + border) + numX)
+            ' start. With nLinkOffset 4, iYShift 10 becomes 10 - 284 + 4 = -270 going up, and
+            ' -270 + 284 - 4 = 10 coming back down.
+            toDS.iYShift = CInt(fromDS.iYShift - (192 + border) + nLinkOffset)
         Else
-            toDS.iYShift = CInt(fromDS.iYShift + (192 + border) - numX)
+            toDS.iYShift = CInt(fromDS.iYShift + (192 + border) - nLinkOffset)
         End If
 
 
